@@ -63,7 +63,7 @@ Partial Class Form6
 
     End Sub
 
-    Friend WithEvents pbメール受信中 As ProgressBar
+    Friend WithEvents pbメール受信中 As System.Windows.Forms.ProgressBar
     Friend WithEvents lbメッセージ As Label
 End Class
 End Namespace
