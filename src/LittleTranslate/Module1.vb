@@ -675,6 +675,7 @@ Module Module1
         Else
             DeepL_URL = DeepL_Paid_URL
         End If
+        If My.Settings.DeepLServerUrl <> "" Then DeepL_URL = My.Settings.DeepLServerUrl & "/v2/glossaries"
         Try
             Using ms As New MemoryStream()
                 json.WriteObject(ms, requestData)
@@ -737,6 +738,7 @@ Module Module1
         Else
             DeepL_URL = DeepL_Paid_URL
         End If
+        If My.Settings.DeepLServerUrl <> "" Then DeepL_URL = My.Settings.DeepLServerUrl & "/v2/glossaries"
         Try
             DeepL_URL = DeepL_URL + "/" + glossary_id
             Using client As New HttpClient()
@@ -777,7 +779,8 @@ Module Module1
             ' Up to 5 retries, each with a 10-second connection timeout.
             Dim transOptions = New TranslatorOptions With {
                 .MaximumNetworkRetries = 5,
-                .PerRetryConnectionTimeout = TimeSpan.FromSeconds(10)
+                .PerRetryConnectionTimeout = TimeSpan.FromSeconds(10),
+                .ServerUrl = If(My.Settings.DeepLServerUrl = "", Nothing, My.Settings.DeepLServerUrl)
             }
 
             Dim langPair(1) As String
@@ -850,7 +853,8 @@ Module Module1
 
             Dim transOptions = New TranslatorOptions With {
                 .MaximumNetworkRetries = 5,
-                .PerRetryConnectionTimeout = TimeSpan.FromSeconds(10)
+                .PerRetryConnectionTimeout = TimeSpan.FromSeconds(10),
+                .ServerUrl = If(My.Settings.DeepLServerUrl = "", Nothing, My.Settings.DeepLServerUrl)
             }
             Dim langPair(1) As String
             langPair(0) = HTTP_TRANS_LANGE.getValueFrom(lang)

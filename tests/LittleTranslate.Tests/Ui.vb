@@ -1,0 +1,107 @@
+Imports System.Diagnostics
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helpers: a fresh settings folder and program state for each test, a message pump that
+''' answers the program's message boxes (recording their text), and the DeepL stand-in server.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The answer given to a box with more than an OK button.</summary>
+    Public Answer As DialogResult = DialogResult.No
+    Private server As Process
+    Private serverUrl As String
+
+    Public Sub Reset()
+        Dim folder = Path.Combine(Path.GetTempPath(), "lt-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", folder)
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", "true")
+        Module1.FirstStart = Nothing
+        Module1.trialOver = False
+        Module1.breakLoop = False
+        Module1.ハッシュテーブル要素削除()
+        Settings.Instance = New Settings
+        My.MySettings.Default.DeepLServerUrl = ""
+        Answer = DialogResult.No
+        SyncLock Messages
+            Messages.Clear()
+        End SyncLock
+    End Sub
+
+    ''' <summary>Path of the settings file the program writes.</summary>
+    Public Function SettingsFile() As String
+        Return Path.Combine(Environment.GetEnvironmentVariable("XDG_CONFIG_HOME"), "LittleTranslate", "LittleTranslate.config")
+    End Function
+
+    Public Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal seconds As Integer = 60)
+        Dim limit = Now.AddSeconds(seconds)
+        Do Until until()
+            If Now > limit Then Throw New TimeoutException("waited " & seconds & " s; messages: " & String.Join(" | ", Messages))
+            Application.DoEvents()
+            AnswerMessageBoxes()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Pumps until the program has shown a message box more, and gives its text.</summary>
+    Public Function NextMessage(Optional ByVal seconds As Integer = 60) As String
+        Dim count = Messages.Count
+        Pump(Function() Messages.Count > count, seconds)
+        Return Messages(count)
+    End Function
+
+    Private Sub AnswerMessageBoxes()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name <> "MessageBoxForm" OrElse f.Tag IsNot Nothing Then Continue For
+            Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
+            Dim text = CStr(f.GetType().GetField("msgbox_text", fields).GetValue(f))
+            Dim buttons = CType(f.GetType().GetField("msgbox_buttons", fields).GetValue(f), MessageBoxButtons)
+            f.Tag = "answered"
+            SyncLock Messages
+                Messages.Add(text)
+            End SyncLock
+            Dim result = If(buttons = MessageBoxButtons.OK, DialogResult.OK, Answer)
+            f.BeginInvoke(New MethodInvoker(Sub() f.DialogResult = result))
+        Next
+    End Sub
+
+    ''' <summary>Starts the DeepL stand-in once and points My.Settings at it.</summary>
+    Public Sub UseDeepLServer()
+        If server Is Nothing Then
+            Dim probe As New TcpListener(IPAddress.Loopback, 0)
+            probe.Start()
+            Dim port = CType(probe.LocalEndpoint, IPEndPoint).Port
+            probe.Stop()
+            Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory,
+                "../../../../../stubs/DeepLServer/bin/Debug/net48/DeepLServer.exe"))
+            server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & port) With {.UseShellExecute = False})
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() server.Kill()
+            serverUrl = "http://127.0.0.1:" & port
+            Dim limit = Now.AddSeconds(30)
+            Do
+                Try
+                    Using c As New TcpClient("127.0.0.1", port)
+                    End Using
+                    Exit Do
+                Catch ex As SocketException
+                    If Now > limit Then Throw
+                    Thread.Sleep(100)
+                End Try
+            Loop
+        End If
+        My.MySettings.Default.DeepLServerUrl = serverUrl
+    End Sub
+
+    ''' <summary>Shows Form8 as the program's start does, and waits until it has loaded.</summary>
+    Public Function ShowForm8() As Form8
+        Dim form = New Form8()
+        form.Show()
+        Pump(Function() Form8.Form8Instance Is form)
+        Return form
+    End Function
+End Module
