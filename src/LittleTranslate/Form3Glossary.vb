@@ -13,7 +13,7 @@ Public Class Form3Glossary
             ' order, so rows within one pair are unordered.
             For Each hash As Hashtable In {日英HashTbl, 英日HashTbl, 日韓HashTbl, 韓日HashTbl, 日中HashTbl, 中日HashTbl, 日仏HashTbl, 仏日HashTbl,
                                            日独HashTbl, 独日HashTbl, 日露HashTbl, 露日HashTbl, 日西HashTbl, 西日HashTbl, 日伊HashTbl, 伊日HashTbl,
-                                           日希HashTbl, 希日HashTbl, 日洪HashTbl, 洪日HashTbl, 日尼HashTbl, 尼日HashTbl}
+                                           日希HashTbl, 希日HashTbl, 日洪HashTbl, 洪日HashTbl, 日尼HashTbl, 尼日HashTbl, 日宇HashTbl, 宇日HashTbl}
 
                 For Each key As String() In hash.Keys
                     Dim valueArray As String() = hash(key)

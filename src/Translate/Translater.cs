@@ -7,12 +7,14 @@ namespace Translate
 {
     public class Translater
     {
+        /// <summary>The address of the translation service, from the setting TranslateServiceUrl.</summary>
+        public static string ServiceUrl = System.Configuration.ConfigurationManager.AppSettings["TranslateServiceUrl"] ?? "https://translate.yandex.net";
 
         public static string запросить_перевод(string source)
         {
             try
             {
-                WebRequest req = WebRequest.Create("https://translate.yandex.net");
+                WebRequest req = WebRequest.Create(ServiceUrl);
                 req.Proxy.Credentials = CredentialCache.DefaultCredentials;
 
                 WebClient c = new WebClient();
@@ -25,7 +27,7 @@ namespace Translate
                 // The text is URL-escaped and null becomes empty, so any input forms a valid
                 // query.
                 string s = c.DownloadString(
-                    @"https://translate.yandex.net/api/v1.5/tr/translate?key=YOUR_API_KEY&text=" + Uri.EscapeDataString(source ?? string.Empty) + "&lang=en-ru");
+                    ServiceUrl + "/api/v1.5/tr/translate?key=YOUR_API_KEY&text=" + Uri.EscapeDataString(source ?? string.Empty) + "&lang=en-ru");
 
                 XmlDocument doc = new XmlDocument();
                 doc.LoadXml(s);

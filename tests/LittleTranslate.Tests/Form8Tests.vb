@@ -1,3 +1,6 @@
+Imports System.Net
+
+<Collection("UI")>
 Public Class Form8Tests
     Public Sub New()
         Ui.Reset()
@@ -14,6 +17,163 @@ Public Class Form8Tests
             Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
             Assert.Equal("[EN-US] 日本", form.txSubject.Text)
             Assert.Equal("[EN-US] 本文です。", form.txBody.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TranslateWithoutDirectionAsksForIt()
+        Using form = Ui.ShowForm8()
+            form.翻訳ToolStripMenuItem.PerformClick()
+            Assert.Equal("翻訳方法を選択してください。", Ui.NextMessage())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TranslateAndSpeakReadsTheTranslationAloud()
+        Dim spoken As New StringWriter()
+        Dim out = Console.Out
+        Console.SetOut(spoken)
+        Try
+            Using form = Ui.ShowForm8()
+                form.cbLang.SelectedIndex = INDX_LANG_EN_TO_JP
+                form.txOrgnSubj.Text = "Hello"
+                form.翻訳Tool1StripMenuItem.PerformClick()
+                Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+                Assert.Equal("[JA] Hello", form.txSubject.Text)
+            End Using
+        Finally
+            Console.SetOut(out)
+        End Try
+        Assert.Contains("[JA] Hello", spoken.ToString())
+    End Sub
+
+    <Fact>
+    Public Sub StopEndsALongTranslation()
+        Using form = Ui.ShowForm8()
+            form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
+            form.txOrgn.Text = String.Join("", Enumerable.Repeat("長い文です。", 5000))
+            form.翻訳ToolStripMenuItem.PerformClick()
+            form.翻訳中止ToolStripMenuItem.PerformClick()
+            Assert.Equal("翻訳を中止しました。", Ui.NextMessage())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VerifyFillsHiddenBoxesAndTheRadioButtonsSwapThem()
+        Using form = Ui.ShowForm8()
+            form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
+            form.CB翻訳検証.Checked = True
+            form.txOrgnSubj.Text = "日本"
+            form.txOrgn.Text = "本文"
+            form.翻訳ToolStripMenuItem.PerformClick()
+            Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+            Assert.Equal("[JA] [EN-US] 日本", form.TB件名非表示.Text)
+            Assert.Equal("[JA] [EN-US] 本文", form.TB本文非表示.Text)
+            form.RB検証後.Checked = True
+            Assert.Equal("[JA] [EN-US] 日本", form.txOrgnSubj.Text)
+            Assert.Equal("日本", form.TB件名非表示.Text)
+            form.RB原文.Checked = True
+            Assert.Equal("日本", form.txOrgnSubj.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SelectionIsTranslatedReversedOnTheTranslatedSide()
+        Using form = Ui.ShowForm8()
+            form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
+            form.txOrgn.Text = "日本語の本文"
+            form.txBody.Text = "English body"
+            form.txOrgn.Select(0, 3)
+            Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txOrgn)
+            form.tsmi選択範囲の翻訳_本文.PerformClick()
+            Assert.Equal("[EN-US] 日本語", Ui.NextMessage())
+            form.txBody.Select(0, 7)
+            Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
+            form.tsmi選択範囲の翻訳_本文.PerformClick()
+            Assert.Equal("[JA] English", Ui.NextMessage())
+            form.txBody.Select(0, 0)
+            Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
+            form.tsmi選択範囲の翻訳_本文.PerformClick()
+            Assert.Equal("翻訳を試したい箇所を選択してください。", Ui.NextMessage())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlossaryIsRegisteredUsedListedAndDeletedOnExit()
+        Dim csv = Path.GetTempFileName()
+        File.WriteAllText(csv, "ja,en,テスト,test" & vbLf & "ja,en,日本,Japan" & vbLf)
+        Assert.Equal(0, 用語集登録情報読み込み(csv))
+        Assert.Equal(0, 用語集登録())
+        Assert.Equal(1, 用語集ID管理HashTbl.Count)
+        Using glossary As New Form3Glossary()
+            glossary.Show()
+            Assert.Equal(2, glossary.lv用語集一覧.Items.Count)
+        End Using
+        Dim form = Ui.ShowForm8()
+        form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
+        form.txOrgnSubj.Text = "日本のテスト"
+        form.翻訳ToolStripMenuItem.PerformClick()
+        Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+        Assert.Equal("[EN-US] Japanのtest", form.txSubject.Text)
+        Dim id = CStr(用語集ID管理HashTbl.Values.Cast(Of Object)().First())
+        form.終了ToolStripMenuItem.PerformClick()
+        Using client As New Net.Http.HttpClient()
+            client.DefaultRequestHeaders.Add("Authorization", "DeepL-Auth-Key test")
+            Dim url = My.MySettings.Default.DeepLServerUrl & "/v2/glossaries/" & id
+            Assert.Equal(HttpStatusCode.NotFound, client.DeleteAsync(url).Result.StatusCode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlossaryRowsThatAreWrongAreRefused()
+        Dim csv = Path.GetTempFileName()
+        For Each row In {"ja,en,テスト", "ja,en,,test", "ja,xx,テスト,test"}
+            File.WriteAllText(csv, row)
+            Dim result As Integer
+            Dim t As New Thread(Sub() result = 用語集登録情報読み込み(csv))
+            t.Start()
+            Assert.StartsWith("エラーが発生しました。（用語集CSVファイル", Ui.NextMessage())
+            t.Join()
+            Assert.Equal(1, result)
+        Next
+        Assert.Equal(0, 日英HashTbl.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheRegisteredAuthKeyIsSentWithTheNextTranslation()
+        Using keyForm As New Form3()
+            keyForm.Show()
+            keyForm.txAuthKey.Text = "my-key:fx"
+            keyForm.cb認証キー有料FL.Checked = True
+            keyForm.btn登録.PerformClick()
+        End Using
+        Assert.Contains("<AuthKey>my-key:fx</AuthKey>", File.ReadAllText(SettingsFile()))
+        Assert.Contains("<AuthKeyFl>1</AuthKeyFl>", File.ReadAllText(SettingsFile()))
+        Dim listener As New HttpListener()
+        listener.Prefixes.Add("http://127.0.0.1:18766/")
+        listener.Start()
+        My.MySettings.Default.DeepLServerUrl = "http://127.0.0.1:18766"
+        Dim translating = Tasks.Task.Run(Function() SndTRansUCommon("日本", "", INDX_LANG_JP_TO_EN, False))
+        Dim c = listener.GetContext()
+        Dim auth = c.Request.Headers("Authorization")
+        c.Request.InputStream.CopyTo(Stream.Null)
+        Dim bytes = Text.Encoding.UTF8.GetBytes("{""translations"":[{""detected_source_language"":""JA"",""text"":""x""}]}")
+        c.Response.ContentType = "application/json"
+        c.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        c.Response.Close()
+        Assert.Equal(0, translating.Result)
+        listener.Stop()
+        Assert.Equal("DeepL-Auth-Key my-key:fx", auth)
+    End Sub
+
+    <Fact>
+    Public Sub WithTheServerDownTheTranslationEndsWithACommunicationError()
+        My.MySettings.Default.DeepLServerUrl = "http://127.0.0.1:9"
+        Using form = Ui.ShowForm8()
+            form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
+            form.txOrgnSubj.Text = "日本"
+            form.翻訳ToolStripMenuItem.PerformClick()
+            Assert.Equal("通信エラーなどにより翻訳が終了しました。", Ui.NextMessage(120))
         End Using
     End Sub
 End Class

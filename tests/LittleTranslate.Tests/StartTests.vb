@@ -1,5 +1,6 @@
 Imports System.Diagnostics
 
+<Collection("UI")>
 Public Class StartTests
     Public Sub New()
         Ui.Reset()

@@ -15,6 +15,22 @@ Public Module Ui
     Public Answer As DialogResult = DialogResult.No
     Private server As Process
     Private serverUrl As String
+    Private answering As Windows.Forms.Timer
+    Private taken As Integer
+
+    ''' <summary>Stops the DeepL stand-in at the end of the run.</summary>
+    Public Class ServerFixture
+        Implements IDisposable
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If server IsNot Nothing Then server.Kill()
+            server = Nothing
+        End Sub
+    End Class
+
+    <CollectionDefinition("UI")>
+    Public Class UiCollection
+        Implements ICollectionFixture(Of ServerFixture)
+    End Class
 
     Public Sub Reset()
         Dim folder = Path.Combine(Path.GetTempPath(), "lt-" & Guid.NewGuid().ToString("N"))
@@ -28,8 +44,13 @@ Public Module Ui
         Settings.Instance = New Settings
         My.MySettings.Default.DeepLServerUrl = ""
         Answer = DialogResult.No
+        ' Answers boxes also while the test thread itself waits in one (a box from a click).
+        If answering IsNot Nothing Then answering.Dispose()
+        answering = New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+        AddHandler answering.Tick, Sub() AnswerMessageBoxes()
         SyncLock Messages
             Messages.Clear()
+            taken = 0
         End SyncLock
     End Sub
 
@@ -50,9 +71,9 @@ Public Module Ui
 
     ''' <summary>Pumps until the program has shown a message box more, and gives its text.</summary>
     Public Function NextMessage(Optional ByVal seconds As Integer = 60) As String
-        Dim count = Messages.Count
-        Pump(Function() Messages.Count > count, seconds)
-        Return Messages(count)
+        Pump(Function() Messages.Count > taken, seconds)
+        taken += 1
+        Return Messages(taken - 1)
     End Function
 
     Private Sub AnswerMessageBoxes()
@@ -80,7 +101,6 @@ Public Module Ui
             Dim exe = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory,
                 "../../../../../stubs/DeepLServer/bin/Debug/net48/DeepLServer.exe"))
             server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & port) With {.UseShellExecute = False})
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() server.Kill()
             serverUrl = "http://127.0.0.1:" & port
             Dim limit = Now.AddSeconds(30)
             Do
@@ -95,6 +115,12 @@ Public Module Ui
             Loop
         End If
         My.MySettings.Default.DeepLServerUrl = serverUrl
+    End Sub
+
+    ''' <summary>Opens a context menu on a control, as a right click does.</summary>
+    Public Sub OpenContextMenu(ByVal menu As ContextMenuStrip, ByVal control As Control)
+        menu.GetType().GetMethod("SetSourceControl", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, {control})
+        menu.Show(control, 0, 0)
     End Sub
 
     ''' <summary>Shows Form8 as the program's start does, and waits until it has loaded.</summary>
