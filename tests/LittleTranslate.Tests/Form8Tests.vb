@@ -117,6 +117,7 @@ Public Class Form8Tests
         Assert.Equal("[EN-US] Japanのtest", form.txSubject.Text)
         Dim id = CStr(用語集ID管理HashTbl.Values.Cast(Of Object)().First())
         form.終了ToolStripMenuItem.PerformClick()
+        Ui.WaitProgressClosed()
         Using client As New Net.Http.HttpClient()
             client.DefaultRequestHeaders.Add("Authorization", "DeepL-Auth-Key test")
             Dim url = My.MySettings.Default.DeepLServerUrl & "/v2/glossaries/" & id
