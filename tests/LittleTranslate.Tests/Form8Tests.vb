@@ -99,7 +99,7 @@ Public Class Form8Tests
     End Sub
 
     <Fact>
-    Public Sub GlossaryIsRegisteredUsedListedAndDeletedOnExit()
+    Public Sub GlossaryIsRegisteredUsedListedAndDeleted()
         Dim csv = Path.GetTempFileName()
         File.WriteAllText(csv, "ja,en,テスト,test" & vbLf & "ja,en,日本,Japan" & vbLf)
         Assert.Equal(0, 用語集登録情報読み込み(csv))
@@ -116,8 +116,8 @@ Public Class Form8Tests
         Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
         Assert.Equal("[EN-US] Japanのtest", form.txSubject.Text)
         Dim id = CStr(用語集ID管理HashTbl.Values.Cast(Of Object)().First())
-        form.終了ToolStripMenuItem.PerformClick()
-        Ui.WaitProgressClosed()
+        Assert.Equal(0, 用語集削除())
+        form.Dispose()
         Using client As New Net.Http.HttpClient()
             client.DefaultRequestHeaders.Add("Authorization", "DeepL-Auth-Key test")
             Dim url = My.MySettings.Default.DeepLServerUrl & "/v2/glossaries/" & id

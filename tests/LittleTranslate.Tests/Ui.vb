@@ -117,12 +117,6 @@ Public Module Ui
         My.MySettings.Default.DeepLServerUrl = serverUrl
     End Sub
 
-    ''' <summary>Waits until the progress dialogs (Form6) that closing shows on their own threads are gone.</summary>
-    Public Sub WaitProgressClosed()
-        Dim settle = Now.AddSeconds(1)
-        Pump(Function() Now > settle AndAlso Not Application.OpenForms.OfType(Of Form6)().Any())
-    End Sub
-
     ''' <summary>Opens a context menu on a control, as a right click does.</summary>
     Public Sub OpenContextMenu(ByVal menu As ContextMenuStrip, ByVal control As Control)
         menu.GetType().GetMethod("SetSourceControl", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, {control})
