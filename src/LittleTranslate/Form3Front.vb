@@ -108,14 +108,15 @@ Public Class Form3Front
         Else
             MailSetting.SendedMails.Clear()
         End If
-        SendedMailsTemp.Clear()
+        SendedMailsTemp?.Clear()
 
         If 新しいアカウントの送信履歴 IsNot Nothing Then
             For Each History As String In 新しいアカウントの送信履歴
                 MailSetting.SendedMails.Add(History)
                 ' SendedMailsTemp holds the decrypted form of each entry in the same order as
-                ' SendedMails, so both are rebuilt together.
-                SendedMailsTemp.Add(DecryptString(History, "study"))
+                ' SendedMails, so both are rebuilt together; before Form1 has loaded, it is Nothing
+                ' and Form1_Load builds it from SendedMails.
+                SendedMailsTemp?.Add(DecryptString(History, "study"))
             Next
         End If
 
@@ -125,12 +126,12 @@ Public Class Form3Front
         Else
             MailSetting.ReceivedMails.Clear()
         End If
-        ReceivedMailsTemp.Clear()
+        ReceivedMailsTemp?.Clear()
 
         If 新しいアカウントの受信履歴 IsNot Nothing Then
             For Each History As String In 新しいアカウントの受信履歴
                 MailSetting.ReceivedMails.Add(History)
-                ReceivedMailsTemp.Add(DecryptString(History, "study"))
+                ReceivedMailsTemp?.Add(DecryptString(History, "study"))
             Next
         End If
 

@@ -187,8 +187,14 @@ Namespace TKMP.Reader
             End Get
         End Property
 
+        ''' <summary>
+        ''' Saves the file as folder &amp; FileName, the path its caller lists; a Windows folder such
+        ''' as C:\temp\ becomes the folders C:/temp under the current one.
+        ''' </summary>
         Public Sub FileSave(ByVal folder As String)
-            Using fs = System.IO.File.Create(Path.Combine(folder, FileName))
+            Dim target = (folder & FileName).Replace("\"c, Path.DirectorySeparatorChar)
+            Directory.CreateDirectory(Path.GetDirectoryName(target))
+            Using fs = System.IO.File.Create(target)
                 part.Content.DecodeTo(fs)
             End Using
         End Sub

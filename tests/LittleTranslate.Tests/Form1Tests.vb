@@ -27,7 +27,7 @@ Public Class Form1Tests
         Dim out = Console.Out
         Console.SetOut(spoken)
         Try
-            form.ToolStripMenuItem6.PerformClick()
+            Ui.Click(form.ToolStripMenuItem6)
             Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
         Finally
             Console.SetOut(out)
@@ -43,7 +43,7 @@ Public Class Form1Tests
         form.txSubject.Text = "Subject line"
         form.txSubject.Select(0, 7)
         Ui.OpenContextMenu(form.cms選択範囲の翻訳_件名, form.txSubject)
-        form.tsmi選択範囲の翻訳_件名.PerformClick()
+        Ui.Click(form.tsmi選択範囲の翻訳_件名)
         Assert.Equal("[JA] Subject", Ui.NextMessage())
     End Sub
 

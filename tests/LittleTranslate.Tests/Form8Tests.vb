@@ -13,7 +13,7 @@ Public Class Form8Tests
             form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
             form.txOrgnSubj.Text = "日本"
             form.txOrgn.Text = "本文です。"
-            form.翻訳ToolStripMenuItem.PerformClick()
+            Ui.Click(form.翻訳ToolStripMenuItem)
             Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
             Assert.Equal("[EN-US] 日本", form.txSubject.Text)
             Assert.Equal("[EN-US] 本文です。", form.txBody.Text)
@@ -23,7 +23,7 @@ Public Class Form8Tests
     <Fact>
     Public Sub TranslateWithoutDirectionAsksForIt()
         Using form = Ui.ShowForm8()
-            form.翻訳ToolStripMenuItem.PerformClick()
+            Ui.Click(form.翻訳ToolStripMenuItem)
             Assert.Equal("翻訳方法を選択してください。", Ui.NextMessage())
         End Using
     End Sub
@@ -37,7 +37,7 @@ Public Class Form8Tests
             Using form = Ui.ShowForm8()
                 form.cbLang.SelectedIndex = INDX_LANG_EN_TO_JP
                 form.txOrgnSubj.Text = "Hello"
-                form.翻訳Tool1StripMenuItem.PerformClick()
+                Ui.Click(form.翻訳Tool1StripMenuItem)
                 Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
                 Assert.Equal("[JA] Hello", form.txSubject.Text)
             End Using
@@ -52,8 +52,8 @@ Public Class Form8Tests
         Using form = Ui.ShowForm8()
             form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
             form.txOrgn.Text = String.Join("", Enumerable.Repeat("長い文です。", 5000))
-            form.翻訳ToolStripMenuItem.PerformClick()
-            form.翻訳中止ToolStripMenuItem.PerformClick()
+            Ui.Click(form.翻訳ToolStripMenuItem)
+            Ui.Click(form.翻訳中止ToolStripMenuItem)
             Assert.Equal("翻訳を中止しました。", Ui.NextMessage())
         End Using
     End Sub
@@ -65,7 +65,7 @@ Public Class Form8Tests
             form.CB翻訳検証.Checked = True
             form.txOrgnSubj.Text = "日本"
             form.txOrgn.Text = "本文"
-            form.翻訳ToolStripMenuItem.PerformClick()
+            Ui.Click(form.翻訳ToolStripMenuItem)
             Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
             Assert.Equal("[JA] [EN-US] 日本", form.TB件名非表示.Text)
             Assert.Equal("[JA] [EN-US] 本文", form.TB本文非表示.Text)
@@ -85,15 +85,15 @@ Public Class Form8Tests
             form.txBody.Text = "English body"
             form.txOrgn.Select(0, 3)
             Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txOrgn)
-            form.tsmi選択範囲の翻訳_本文.PerformClick()
+            Ui.Click(form.tsmi選択範囲の翻訳_本文)
             Assert.Equal("[EN-US] 日本語", Ui.NextMessage())
             form.txBody.Select(0, 7)
             Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
-            form.tsmi選択範囲の翻訳_本文.PerformClick()
+            Ui.Click(form.tsmi選択範囲の翻訳_本文)
             Assert.Equal("[JA] English", Ui.NextMessage())
             form.txBody.Select(0, 0)
             Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
-            form.tsmi選択範囲の翻訳_本文.PerformClick()
+            Ui.Click(form.tsmi選択範囲の翻訳_本文)
             Assert.Equal("翻訳を試したい箇所を選択してください。", Ui.NextMessage())
         End Using
     End Sub
@@ -112,7 +112,7 @@ Public Class Form8Tests
         Dim form = Ui.ShowForm8()
         form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
         form.txOrgnSubj.Text = "日本のテスト"
-        form.翻訳ToolStripMenuItem.PerformClick()
+        Ui.Click(form.翻訳ToolStripMenuItem)
         Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
         Assert.Equal("[EN-US] Japanのtest", form.txSubject.Text)
         Dim id = CStr(用語集ID管理HashTbl.Values.Cast(Of Object)().First())
@@ -146,7 +146,7 @@ Public Class Form8Tests
             keyForm.Show()
             keyForm.txAuthKey.Text = "my-key:fx"
             keyForm.cb認証キー有料FL.Checked = True
-            keyForm.btn登録.PerformClick()
+            Ui.Click(keyForm.btn登録)
         End Using
         Assert.Contains("<AuthKey>my-key:fx</AuthKey>", File.ReadAllText(SettingsFile()))
         Assert.Contains("<AuthKeyFl>1</AuthKeyFl>", File.ReadAllText(SettingsFile()))
@@ -173,7 +173,7 @@ Public Class Form8Tests
         Using form = Ui.ShowForm8()
             form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
             form.txOrgnSubj.Text = "日本"
-            form.翻訳ToolStripMenuItem.PerformClick()
+            Ui.Click(form.翻訳ToolStripMenuItem)
             Assert.Equal("通信エラーなどにより翻訳が終了しました。", Ui.NextMessage(120))
         End Using
     End Sub
