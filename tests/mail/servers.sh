@@ -8,6 +8,10 @@ set -eu
 DIR=${1:-/tmp/littletranslate-mail}
 pkill -f "$DIR/dovecot.conf" 2>/dev/null || true
 pkill -f "aiosmtpd -n -l 127.0.0.1:10025" 2>/dev/null || true
+for i in $(seq 50); do  # until the servers stopped above have let go of their ports
+  (exec 3<>/dev/tcp/127.0.0.1/10110) 2>/dev/null || (exec 3<>/dev/tcp/127.0.0.1/10025) 2>/dev/null || break
+  sleep 0.2
+done
 rm -rf "$DIR"
 mkdir -p "$DIR/run" "$DIR/maildir/new" "$DIR/maildir/cur" "$DIR/maildir/tmp" "$DIR/smtp/new" "$DIR/smtp/cur" "$DIR/smtp/tmp"
 chown -R nobody:nogroup "$DIR/maildir"
