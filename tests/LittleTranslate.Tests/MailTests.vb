@@ -311,9 +311,9 @@ Public Class MailTests
     Public Sub PastTheTrialTranslatingSendingAndReceivingAreRefused()
         Dim form = OpenMailWindow(Sub() UseAccount())
         trialOver = True
-        Ui.Click(Form8.Form8Instance.翻訳ToolStripMenuItem)
-        Ui.Click(form.ToolStripMenuItem2)
-        Ui.Click(form.ToolStripMenuItem4)
-        Assert.Equal({"試用期間が超過しました。", "試用期間が超過しました。", "試用期間が超過しました。"}, {Ui.NextMessage(), Ui.NextMessage(), Ui.NextMessage()})
+        For Each item In {form.ToolStripMenuItem2, form.ToolStripMenuItem4, Form8.Form8Instance.翻訳ToolStripMenuItem}
+            Ui.Click(item)
+            Assert.Equal("試用期間が超過しました。", Ui.NextMessage())
+        Next
     End Sub
 End Class
