@@ -122,21 +122,21 @@ Partial Public Class FrmDevnagType
         RichTextBox1.Text = RichTextBox1.Text + cmd141.Text
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         ' 00000409 is the US English keyboard layout.
         SwitchKeyboardLang("00000409")
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ' Selects layout A0000409, the same layout that is selected again after saving.
         SwitchKeyboardLang("A0000409")
     End Sub
 
-    Private Sub cmdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdclose.Click
         Me.Close()
     End Sub
 
-    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged
         Dim FonSze As Single
         ' The item text is converted to Single using the current culture. Text that is not a
         ' number throws InvalidCastException.
@@ -146,17 +146,17 @@ Partial Public Class FrmDevnagType
         RichTextBox1.Font = New Font(RichTextBox1.Font.Name, FonSze, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
     End Sub
 
-    Private Sub cmdhelp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdhelp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdhelp.Click
         HelpType = ""
         HelpType = "Typinghelp"
         Form8.ShowDialog()
     End Sub
 
-    Private Sub cmdclose_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdclose_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdclose.Click
         Me.Close()
     End Sub
 
-    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         Dim FonSze As Single
         FonSze = DomainUpDown1.Text
         ' The family is read from the radio button's own font, so each button is drawn in the font
@@ -242,7 +242,7 @@ Partial Public Class FrmDevnagType
         Me.Close()
     End Sub
 
-    Private Sub RichTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub RichTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown
         If isitevaluation Then
             If e.Control Then
                 ' Ctrl+C and Ctrl+Insert are both copy shortcuts, and Ctrl+X is cut. In evaluation
@@ -258,7 +258,7 @@ Partial Public Class FrmDevnagType
         End If
     End Sub
 
-    Private Sub RichTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RichTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
         ' Len counts UTF-16 code units, so vowel signs and viramas count separately: "नमस्ते"
         ' shows "Length= 6".
         Label2.Text = "Length= " & Trim(Len(RichTextBox1.Text))

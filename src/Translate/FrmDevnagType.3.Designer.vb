@@ -54,6 +54,55 @@ Partial Class FrmDevnagType
     Public WithEvents cmd42 As System.Windows.Forms.Button
     Public WithEvents cmd41 As System.Windows.Forms.Button
     Public WithEvents cmd40 As System.Windows.Forms.Button
+    Public WithEvents cmd1 As System.Windows.Forms.Button
+    Public WithEvents cmd2 As System.Windows.Forms.Button
+    Public WithEvents cmd3 As System.Windows.Forms.Button
+    Public WithEvents cmd4 As System.Windows.Forms.Button
+    Public WithEvents cmd5 As System.Windows.Forms.Button
+    Public WithEvents cmd6 As System.Windows.Forms.Button
+    Public WithEvents cmd7 As System.Windows.Forms.Button
+    Public WithEvents cmd8 As System.Windows.Forms.Button
+    Public WithEvents cmd9 As System.Windows.Forms.Button
+    Public WithEvents cmd11 As System.Windows.Forms.Button
+    Public WithEvents cmd12 As System.Windows.Forms.Button
+    Public WithEvents cmd13 As System.Windows.Forms.Button
+    Public WithEvents cmd14 As System.Windows.Forms.Button
+    Public WithEvents cmd15 As System.Windows.Forms.Button
+    Public WithEvents cmd16 As System.Windows.Forms.Button
+    Public WithEvents cmd17 As System.Windows.Forms.Button
+    Public WithEvents cmd18 As System.Windows.Forms.Button
+    Public WithEvents cmd19 As System.Windows.Forms.Button
+    Public WithEvents cmd20 As System.Windows.Forms.Button
+    Public WithEvents cmd21 As System.Windows.Forms.Button
+    Public WithEvents cmd22 As System.Windows.Forms.Button
+    Public WithEvents cmd23 As System.Windows.Forms.Button
+    Public WithEvents cmd24 As System.Windows.Forms.Button
+    Public WithEvents cmd25 As System.Windows.Forms.Button
+    Public WithEvents cmd26 As System.Windows.Forms.Button
+    Public WithEvents cmd27 As System.Windows.Forms.Button
+    Public WithEvents cmd28 As System.Windows.Forms.Button
+    Public WithEvents cmd29 As System.Windows.Forms.Button
+    Public WithEvents cmd30 As System.Windows.Forms.Button
+    Public WithEvents cmd31 As System.Windows.Forms.Button
+    Public WithEvents cmd32 As System.Windows.Forms.Button
+    Public WithEvents cmd33 As System.Windows.Forms.Button
+    Public WithEvents cmd34 As System.Windows.Forms.Button
+    Public WithEvents cmd36 As System.Windows.Forms.Button
+    Public WithEvents cmd37 As System.Windows.Forms.Button
+    Public WithEvents cmd38 As System.Windows.Forms.Button
+    Public WithEvents cmd39 As System.Windows.Forms.Button
+    Public WithEvents cmd102 As System.Windows.Forms.Button
+    Public WithEvents cmdclose As System.Windows.Forms.Button
+    Public WithEvents cmdhelp As System.Windows.Forms.Button
+    Public WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Public WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Public WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Public WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Public WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Public WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Public WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Public WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Private components As System.ComponentModel.IContainer
 
 End Class
 End Namespace

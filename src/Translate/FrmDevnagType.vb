@@ -33,7 +33,7 @@ Partial Public Class FrmDevnagType
     ''' Evaluation limits are applied before the font and keyboard setup. Every later step runs in
     ''' both modes.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If isitevaluation Then
 
             ' The changed title is the only window-level sign of evaluation mode; the full version
@@ -70,7 +70,7 @@ Partial Public Class FrmDevnagType
     ''' which character is typed, so editing a caption in the designer changes what that key
     ''' inserts.
     ''' </summary>
-    Private Sub cmd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd1.Click
 
         ' The whole Text property is reassigned rather than inserted into, so any rich formatting
         ' in the box is replaced by plain text in the current font.
@@ -78,43 +78,43 @@ Partial Public Class FrmDevnagType
     End Sub
 
 
-    Private Sub cmd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd2.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd2.Text)
     End Sub
 
-    Private Sub cmd3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd3.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd3.Text)
     End Sub
 
-    Private Sub cmd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd4.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd4.Text)
     End Sub
 
-    Private Sub cmd5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd5.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd5.Text)
     End Sub
 
-    Private Sub cmd6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd6.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd6.Text)
     End Sub
 
-    Private Sub cmd7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd7.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd7.Text)
     End Sub
 
-    Private Sub cmd8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd8.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd8.Text)
     End Sub
 
-    Private Sub cmd9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd9.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd9.Text)
     End Sub
@@ -128,132 +128,132 @@ Partial Public Class FrmDevnagType
         RichTextBox1.Text = RichTextBox1.Text & (cmd10.Text)
     End Sub
 
-    Private Sub cmd11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd11.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd11.Text)
     End Sub
 
-    Private Sub cmd12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd12.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd12.Text)
     End Sub
 
-    Private Sub cmd13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd13.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd13.Text)
     End Sub
 
-    Private Sub cmd14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd14.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd14.Text)
     End Sub
 
-    Private Sub cmd15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd15.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd15.Text)
     End Sub
 
-    Private Sub cmd16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd16.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd16.Text)
     End Sub
 
-    Private Sub cmd17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd17.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd17.Text)
     End Sub
 
-    Private Sub cmd18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd18.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd18.Text)
     End Sub
 
-    Private Sub cmd19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd19.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd19.Text)
     End Sub
 
-    Private Sub cmd20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd20.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd20.Text)
     End Sub
 
-    Private Sub cmd21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd21.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd21.Text)
     End Sub
 
-    Private Sub cmd22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd22.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd22.Text)
     End Sub
 
-    Private Sub cmd23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd23.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd23.Text)
     End Sub
 
-    Private Sub cmd24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd24.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd24.Text)
     End Sub
 
-    Private Sub cmd25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd25.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd25.Text)
     End Sub
 
-    Private Sub cmd26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd26.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd26.Text)
     End Sub
 
-    Private Sub cmd27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd27.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd27.Text)
     End Sub
 
-    Private Sub cmd28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd28.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd28.Text)
     End Sub
 
-    Private Sub cmd29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd29.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd29.Text)
     End Sub
 
-    Private Sub cmd30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd30.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd30.Text)
     End Sub
 
-    Private Sub cmd31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd31.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd31.Text)
     End Sub
 
-    Private Sub cmd32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd32.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd32.Text)
     End Sub
 
-    Private Sub cmd33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd33.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd33.Text)
     End Sub
 
-    Private Sub cmd34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd34.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd34.Text)
@@ -264,24 +264,24 @@ Partial Public Class FrmDevnagType
         RichTextBox1.Text = RichTextBox1.Text & (cmd35.Text)
     End Sub
 
-    Private Sub cmd36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd36.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd36.Text)
     End Sub
 
-    Private Sub cmd37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd37.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd37.Text)
     End Sub
 
-    Private Sub cmd38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd38.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd38.Text)
     End Sub
 
-    Private Sub cmd39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd39.Click
 
 
     RichTextBox1.Text = RichTextBox1.Text & (cmd39.Text)
@@ -686,7 +686,7 @@ Partial Public Class FrmDevnagType
     End Sub
 
 
-    Private Sub cmd102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd102.Click
 
         RichTextBox1.Text = RichTextBox1.Text & (cmd102.Text)
     End Sub

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports MimeKit
 
 ''' <summary>
-''' Mail jobs against the servers of tests/mail/servers.sh (started by .ci/run): POP3 on
+''' Mail jobs against the servers of tests/servers.sh (started by .ci/run): POP3 on
 ''' 127.0.0.1:10110 (user / secret), SMTP on 127.0.0.1:10025 storing each mail in a file.
 ''' </summary>
 <Collection("UI")>

@@ -20,12 +20,24 @@ Public Module Ui
     Private ReadOnly pending As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private ReadOnly failures As New List(Of Exception)
 
-    ''' <summary>Stops the DeepL stand-in at the end of the run.</summary>
+    ''' <summary>
+    ''' Stops the DeepL stand-in at the end of the run, and lets the program's own threads end
+    ''' (progress dialogs, message boxes of workers), which would keep the test host alive.
+    ''' </summary>
     Public Class ServerFixture
         Implements IDisposable
         Public Sub Dispose() Implements IDisposable.Dispose
             If server IsNot Nothing Then server.Kill()
             server = Nothing
+            ProgressStop = False
+            For i = 1 To 50
+                Dim boxes = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                For Each box In boxes
+                    box.BeginInvoke(New MethodInvoker(Sub() box.DialogResult = DialogResult.OK))
+                Next
+                If boxes.Count = 0 AndAlso Not Application.OpenForms.OfType(Of Form6)().Any() Then Exit For
+                Thread.Sleep(100)
+            Next
         End Sub
     End Class
 

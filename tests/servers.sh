@@ -1,13 +1,15 @@
 #!/usr/bin/env bash
-# Starts the mail servers the mail tests use, on this machine, as root (Debian's dovecot-core,
-# dovecot-pop3d and python3-aiosmtpd):
+# Starts the servers the tests use, on this machine, as root (Debian's dovecot-core,
+# dovecot-pop3d, python3-aiosmtpd and socat):
 #   POP3 127.0.0.1:10110, user "user", password "secret", maildir $DIR/maildir
 #   SMTP 127.0.0.1:10025, no AUTH, each received message stored as a file in $DIR/smtp/new
+#   daytime 127.0.0.1:10013, one line with the current UTC time ("yyyy-mm-ddThh:mm:ssZ")
 # DIR is /tmp/littletranslate-mail unless given as the first argument.
 set -eu
 DIR=${1:-/tmp/littletranslate-mail}
 pkill -f "$DIR/dovecot.conf" 2>/dev/null || true
 pkill -f "aiosmtpd -n -l 127.0.0.1:10025" 2>/dev/null || true
+pkill -f "TCP-LISTEN:10013" 2>/dev/null || true
 for i in $(seq 50); do  # until the servers stopped above have let go of their ports
   (exec 3<>/dev/tcp/127.0.0.1/10110) 2>/dev/null || (exec 3<>/dev/tcp/127.0.0.1/10025) 2>/dev/null || break
   sleep 0.2
@@ -52,9 +54,11 @@ service pop3-login {
 }
 CONF
 setsid /usr/sbin/dovecot -F -c "$DIR/dovecot.conf" > "$DIR/dovecot.out" 2>&1 < /dev/null &
+setsid socat TCP-LISTEN:10013,bind=127.0.0.1,reuseaddr,fork SYSTEM:'date -u +%FT%TZ' < /dev/null > /dev/null 2>&1 &
 setsid /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:10025 -c aiosmtpd.handlers.Mailbox "$DIR/smtp" > "$DIR/smtp.out" 2>&1 < /dev/null &
 for i in $(seq 50); do
-  (exec 3<>/dev/tcp/127.0.0.1/10110) 2>/dev/null && (exec 3<>/dev/tcp/127.0.0.1/10025) 2>/dev/null && exit 0
+  (exec 3<>/dev/tcp/127.0.0.1/10110) 2>/dev/null && (exec 3<>/dev/tcp/127.0.0.1/10025) 2>/dev/null &&
+    (exec 3<>/dev/tcp/127.0.0.1/10013) 2>/dev/null && exit 0
   sleep 0.2
 done
-echo "mail servers did not start" >&2; cat "$DIR"/*.out "$DIR/dovecot.log" >&2 2>/dev/null; exit 1
+echo "servers did not start" >&2; cat "$DIR"/*.out "$DIR/dovecot.log" >&2 2>/dev/null; exit 1
