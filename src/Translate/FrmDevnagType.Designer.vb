@@ -1,4 +1,5 @@
 Namespace Translate
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmDevnagType
     Inherits System.Windows.Forms.Form
 

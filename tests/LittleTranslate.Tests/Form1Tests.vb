@@ -11,7 +11,7 @@ Public Class Form1Tests
     Private Shared Function OpenForm1() As Form1
         Dim main = Ui.ShowForm8()
         main.cbTargetsOfTranslate.SelectedIndex = 1
-        Ui.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
+        Dialogs.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
         Dim form = Form1.Form1Instance
         form.cbTargetsOfTranslate.SelectedIndex = 0
         form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
@@ -27,8 +27,8 @@ Public Class Form1Tests
         Dim out = Console.Out
         Console.SetOut(spoken)
         Try
-            Ui.Click(form.ToolStripMenuItem6)
-            Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+            Dialogs.Click(form.ToolStripMenuItem6)
+            Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
         Finally
             Console.SetOut(out)
         End Try
@@ -43,8 +43,8 @@ Public Class Form1Tests
         form.txSubject.Text = "Subject line"
         form.txSubject.Select(0, 7)
         Ui.OpenContextMenu(form.cms選択範囲の翻訳_件名, form.txSubject)
-        Ui.Click(form.tsmi選択範囲の翻訳_件名)
-        Assert.Equal("[JA] Subject", Ui.NextMessage())
+        Dialogs.Click(form.tsmi選択範囲の翻訳_件名)
+        Assert.Equal("[JA] Subject", Dialogs.NextMessage())
     End Sub
 
     <Fact>
@@ -56,7 +56,7 @@ Public Class Form1Tests
         mail.Recipients.Add(New Outlook.Recipient With {.Type = 2, .Name = "", .Address = "cc@example.com"})
         Dim item As New EditItem With {.objItem = mail, .form = form, .lang = INDX_LANG_JP_TO_EN, .wayOfTranslate = 1}
         item.main()
-        Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+        Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
         Assert.Equal("宛先<to@example.com>;", form.txRecipient.Text)
         Assert.Equal("cc@example.com;", form.txCC.Text)
         Assert.Equal("送信者<from@example.com>", form.txSender.Text)

@@ -13,8 +13,8 @@ Public Class Form8Tests
             form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
             form.txOrgnSubj.Text = "日本"
             form.txOrgn.Text = "本文です。"
-            Ui.Click(form.翻訳ToolStripMenuItem)
-            Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+            Dialogs.Click(form.翻訳ToolStripMenuItem)
+            Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
             Assert.Equal("[EN-US] 日本", form.txSubject.Text)
             Assert.Equal("[EN-US] 本文です。", form.txBody.Text)
         End Using
@@ -23,8 +23,8 @@ Public Class Form8Tests
     <Fact>
     Public Sub TranslateWithoutDirectionAsksForIt()
         Using form = Ui.ShowForm8()
-            Ui.Click(form.翻訳ToolStripMenuItem)
-            Assert.Equal("翻訳方法を選択してください。", Ui.NextMessage())
+            Dialogs.Click(form.翻訳ToolStripMenuItem)
+            Assert.Equal("翻訳方法を選択してください。", Dialogs.NextMessage())
         End Using
     End Sub
 
@@ -37,8 +37,8 @@ Public Class Form8Tests
             Using form = Ui.ShowForm8()
                 form.cbLang.SelectedIndex = INDX_LANG_EN_TO_JP
                 form.txOrgnSubj.Text = "Hello"
-                Ui.Click(form.翻訳Tool1StripMenuItem)
-                Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+                Dialogs.Click(form.翻訳Tool1StripMenuItem)
+                Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
                 Assert.Equal("[JA] Hello", form.txSubject.Text)
             End Using
         Finally
@@ -52,9 +52,9 @@ Public Class Form8Tests
         Using form = Ui.ShowForm8()
             form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
             form.txOrgn.Text = String.Join("", Enumerable.Repeat("長い文です。", 5000))
-            Ui.Click(form.翻訳ToolStripMenuItem)
-            Ui.Click(form.翻訳中止ToolStripMenuItem)
-            Assert.Equal("翻訳を中止しました。", Ui.NextMessage())
+            Dialogs.Click(form.翻訳ToolStripMenuItem)
+            Dialogs.Click(form.翻訳中止ToolStripMenuItem)
+            Assert.Equal("翻訳を中止しました。", Dialogs.NextMessage())
         End Using
     End Sub
 
@@ -65,8 +65,8 @@ Public Class Form8Tests
             form.CB翻訳検証.Checked = True
             form.txOrgnSubj.Text = "日本"
             form.txOrgn.Text = "本文"
-            Ui.Click(form.翻訳ToolStripMenuItem)
-            Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+            Dialogs.Click(form.翻訳ToolStripMenuItem)
+            Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
             Assert.Equal("[JA] [EN-US] 日本", form.TB件名非表示.Text)
             Assert.Equal("[JA] [EN-US] 本文", form.TB本文非表示.Text)
             form.RB検証後.Checked = True
@@ -85,16 +85,16 @@ Public Class Form8Tests
             form.txBody.Text = "English body"
             form.txOrgn.Select(0, 3)
             Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txOrgn)
-            Ui.Click(form.tsmi選択範囲の翻訳_本文)
-            Assert.Equal("[EN-US] 日本語", Ui.NextMessage())
+            Dialogs.Click(form.tsmi選択範囲の翻訳_本文)
+            Assert.Equal("[EN-US] 日本語", Dialogs.NextMessage())
             form.txBody.Select(0, 7)
             Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
-            Ui.Click(form.tsmi選択範囲の翻訳_本文)
-            Assert.Equal("[JA] English", Ui.NextMessage())
+            Dialogs.Click(form.tsmi選択範囲の翻訳_本文)
+            Assert.Equal("[JA] English", Dialogs.NextMessage())
             form.txBody.Select(0, 0)
             Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
-            Ui.Click(form.tsmi選択範囲の翻訳_本文)
-            Assert.Equal("翻訳を試したい箇所を選択してください。", Ui.NextMessage())
+            Dialogs.Click(form.tsmi選択範囲の翻訳_本文)
+            Assert.Equal("翻訳を試したい箇所を選択してください。", Dialogs.NextMessage())
         End Using
     End Sub
 
@@ -112,8 +112,8 @@ Public Class Form8Tests
         Dim form = Ui.ShowForm8()
         form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
         form.txOrgnSubj.Text = "日本のテスト"
-        Ui.Click(form.翻訳ToolStripMenuItem)
-        Assert.Equal("翻訳が終了しました。", Ui.NextMessage())
+        Dialogs.Click(form.翻訳ToolStripMenuItem)
+        Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
         Assert.Equal("[EN-US] Japanのtest", form.txSubject.Text)
         Dim id = CStr(用語集ID管理HashTbl.Values.Cast(Of Object)().First())
         Assert.Equal(0, 用語集削除())
@@ -133,7 +133,7 @@ Public Class Form8Tests
             Dim result As Integer
             Dim t As New Thread(Sub() result = 用語集登録情報読み込み(csv))
             t.Start()
-            Assert.StartsWith("エラーが発生しました。（用語集CSVファイル", Ui.NextMessage())
+            Assert.StartsWith("エラーが発生しました。（用語集CSVファイル", Dialogs.NextMessage())
             t.Join()
             Assert.Equal(1, result)
         Next
@@ -146,7 +146,7 @@ Public Class Form8Tests
             keyForm.Show()
             keyForm.txAuthKey.Text = "my-key:fx"
             keyForm.cb認証キー有料FL.Checked = True
-            Ui.Click(keyForm.btn登録)
+            Dialogs.Click(keyForm.btn登録)
         End Using
         Assert.Contains("<AuthKey>my-key:fx</AuthKey>", File.ReadAllText(SettingsFile()))
         Assert.Contains("<AuthKeyFl>1</AuthKeyFl>", File.ReadAllText(SettingsFile()))
@@ -173,8 +173,8 @@ Public Class Form8Tests
         Using form = Ui.ShowForm8()
             form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
             form.txOrgnSubj.Text = "日本"
-            Ui.Click(form.翻訳ToolStripMenuItem)
-            Assert.Equal("通信エラーなどにより翻訳が終了しました。", Ui.NextMessage(120))
+            Dialogs.Click(form.翻訳ToolStripMenuItem)
+            Assert.Equal("通信エラーなどにより翻訳が終了しました。", Dialogs.NextMessage(120))
         End Using
     End Sub
 End Class

@@ -36,12 +36,12 @@ Public Class MailTests
         Dim main = Ui.ShowForm8()
         If setUp IsNot Nothing Then setUp()
         main.cbTargetsOfTranslate.SelectedIndex = 1
-        Ui.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
+        Dialogs.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
         Return Form1.Form1Instance
     End Function
 
     Private Shared Function Shown(Of T As Form)() As T
-        Ui.Pump(Function() Application.OpenForms.OfType(Of T)().Any(Function(f) f.Visible))
+        Dialogs.Pump(Function() Application.OpenForms.OfType(Of T)().Any(Function(f) f.Visible))
         Return Application.OpenForms.OfType(Of T)().First(Function(f) f.Visible)
     End Function
 
@@ -72,10 +72,10 @@ Public Class MailTests
             .SendedMails1 = New Specialized.StringCollection From {EncryptString("account 1", "study")}
         End With
         Settings.SaveToXmlFile()
-        Ui.Answer = DialogResult.OK
-        Ui.Click(main.設定ToolStripMenuItem)
+        Dialogs.Answer = DialogResult.OK
+        Dialogs.Click(main.設定ToolStripMenuItem)
         Dim front = Shown(Of Form3Front)()
-        Ui.OnShown(Of Form3Mail)(
+        Dialogs.OnShown(Of Form3Mail)(
             Sub(f)
                 f.txアカウント名.Text = "個人"
                 f.txReceiveHost.Text = "127.0.0.1"
@@ -83,22 +83,22 @@ Public Class MailTests
                 f.txReceivePort.Text = "pop"
                 f.txSendSrvCredAccount.Text = "user"
                 f.txSendSrvCredPassword.Text = "secret"
-                Ui.Click(f.btn設定)
+                Dialogs.Click(f.btn設定)
                 f.txReceivePort.Text = "10110"
                 f.txSendPort.Text = "70000"
-                Ui.Click(f.btn設定)
+                Dialogs.Click(f.btn設定)
             End Sub)
-        Ui.Click(front.btnアカウント1)
-        Assert.Equal("受信メールサーバポート番号には数値を指定してください。", Ui.NextMessage())
-        Assert.Equal("送信メールサーバポート番号の指定を確認してください。（1-65535）", Ui.NextMessage())
-        Assert.StartsWith("以下の設定を行いますか？", Ui.NextMessage())
+        Dialogs.Click(front.btnアカウント1)
+        Assert.Equal("受信メールサーバポート番号には数値を指定してください。", Dialogs.NextMessage())
+        Assert.Equal("送信メールサーバポート番号の指定を確認してください。（1-65535）", Dialogs.NextMessage())
+        Assert.StartsWith("以下の設定を行いますか？", Dialogs.NextMessage())
         Assert.Equal("個人", front.btnアカウント1.Text)
         With Settings.Instance
             Assert.Equal("10110", .ReceivePort1)
             Assert.NotEqual("secret", .SendSrvCredPassword1)
             Assert.Equal("secret", DecryptString(.SendSrvCredPassword1, "study"))
             front.rbtn1.Checked = True
-            Ui.Click(front.btnOK)
+            Dialogs.Click(front.btnOK)
             Assert.Equal("1", .CurrentAcount)
             Assert.Equal("127.0.0.1", .ReceiveHost)
             Assert.Equal(.SendSrvCredPassword1, .SendSrvCredPassword)
@@ -119,10 +119,10 @@ Public Class MailTests
         form.txSubject.Text = "Re: test"
         form.txBody.Text = "本文"
         form.lb添付ファイル.Items.Add(attached)
-        Ui.Answer = DialogResult.OK
-        Ui.Click(form.ToolStripMenuItem2)
-        Assert.StartsWith("以下のメールを送信しますか？", Ui.NextMessage())
-        Assert.Equal("メール送信しました。", Ui.NextMessage())
+        Dialogs.Answer = DialogResult.OK
+        Dialogs.Click(form.ToolStripMenuItem2)
+        Assert.StartsWith("以下のメールを送信しますか？", Dialogs.NextMessage())
+        Assert.Equal("メール送信しました。", Dialogs.NextMessage())
         Dim sent = MimeMessage.Load(Directory.GetFiles(Path.Combine(MailDir, "smtp/new")).Single())
         Assert.Equal("""差出人"" <from@example.com>", sent.From.ToString())
         Assert.Equal({"to@example.com", "to2@example.com"}, sent.To.Mailboxes.Select(Function(m) m.Address))
@@ -138,22 +138,22 @@ Public Class MailTests
     <Fact>
     Public Sub SendingRefusesMissingSettingsSenderAndRecipientAndAFailedSendKeepsNoHistory()
         Dim form = OpenMailWindow()
-        Ui.Click(form.ToolStripMenuItem2)
-        Assert.StartsWith("送信メールサーバー、認証アカウント、認証パスワードのいずれかが設定されていません。", Ui.NextMessage())
+        Dialogs.Click(form.ToolStripMenuItem2)
+        Assert.StartsWith("送信メールサーバー、認証アカウント、認証パスワードのいずれかが設定されていません。", Dialogs.NextMessage())
         UseAccount(sendPort:="10026")
-        Ui.Click(form.ToolStripMenuItem2)
-        Assert.StartsWith("送信者は省略できません。", Ui.NextMessage())
+        Dialogs.Click(form.ToolStripMenuItem2)
+        Assert.StartsWith("送信者は省略できません。", Dialogs.NextMessage())
         form.txSender.Text = "from@example.com"
-        Ui.Click(form.ToolStripMenuItem2)
-        Assert.StartsWith("宛先は省略できません。", Ui.NextMessage())
+        Dialogs.Click(form.ToolStripMenuItem2)
+        Assert.StartsWith("宛先は省略できません。", Dialogs.NextMessage())
         form.txRecipient.Text = "to@example.com"
-        Ui.Click(form.ToolStripMenuItem2)
-        Assert.StartsWith("宛先の設定を確認してください。", Ui.NextMessage())
+        Dialogs.Click(form.ToolStripMenuItem2)
+        Assert.StartsWith("宛先の設定を確認してください。", Dialogs.NextMessage())
         form.txRecipient.Text = "<to@example.com>"
-        Ui.Answer = DialogResult.OK
-        Ui.Click(form.ToolStripMenuItem2)
-        Assert.StartsWith("以下のメールを送信しますか？", Ui.NextMessage())
-        Assert.Equal("メール送信エラー", Ui.NextMessage())
+        Dialogs.Answer = DialogResult.OK
+        Dialogs.Click(form.ToolStripMenuItem2)
+        Assert.StartsWith("以下のメールを送信しますか？", Dialogs.NextMessage())
+        Assert.Equal("メール送信エラー", Dialogs.NextMessage())
         Assert.Empty(SendedMailsTemp)
         Assert.Empty(Settings.Instance.SendedMails)
     End Sub
@@ -170,10 +170,10 @@ Public Class MailTests
         Raise(form.lb添付ファイル, "OnDragDrop", args)
         Assert.Equal({first, second}, form.lb添付ファイル.Items.Cast(Of String)())
         form.lb添付ファイル.SelectedIndex = 0
-        Ui.Answer = DialogResult.OK
+        Dialogs.Answer = DialogResult.OK
         Ui.OpenContextMenu(form.lb添付ファイル.ContextMenuStrip, form.lb添付ファイル)
-        Ui.Click(form.tsmi選択を取り消し)
-        Assert.Equal("添付ファイルを取り消しますか？" & vbCrLf & first, Ui.NextMessage())
+        Dialogs.Click(form.tsmi選択を取り消し)
+        Assert.Equal("添付ファイルを取り消しますか？" & vbCrLf & first, Dialogs.NextMessage())
         Assert.Equal({second}, form.lb添付ファイル.Items.Cast(Of String)())
     End Sub
 
@@ -184,21 +184,21 @@ Public Class MailTests
                 Settings.Instance.SendedMails.Add(EncryptString("20261201093000:me<me@example.com>:<to@example.com>::Re" & vbNullChar & " a:本文", "study"))
                 Settings.Instance.SendedMails.Add(EncryptString("20261202100000:me<me@example.com>:<to2@example.com>::b", "study"))
             End Sub)
-        Ui.Click(form.ToolStripMenuItem3)
+        Dialogs.Click(form.ToolStripMenuItem3)
         Dim history = Shown(Of Form4)()
         Assert.Equal({"2026/12/01 09:30:00", "me<me@example.com>", "<to@example.com>", "", "Re: a"},
                      history.lv送信履歴一覧.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
         history.lv送信履歴一覧.Items(1).Selected = True
-        Ui.Click(history.btn選択)
+        Dialogs.Click(history.btn選択)
         Assert.Equal("<to2@example.com>", form.txRecipient.Text)
         Assert.Equal("2026/12/02 10:00:00", form.txDeliveryTime.Text)
         Assert.Equal("送信した本文は履歴にありません。", form.txBody.Text)
-        Ui.Click(form.ToolStripMenuItem3)
+        Dialogs.Click(form.ToolStripMenuItem3)
         history = Shown(Of Form4)()
         history.lv送信履歴一覧.Items(0).Selected = True
-        Ui.Answer = DialogResult.OK
-        Ui.Click(history.btn削除)
-        Assert.Equal("送信履歴を削除しますか？", Ui.NextMessage())
+        Dialogs.Answer = DialogResult.OK
+        Dialogs.Click(history.btn削除)
+        Assert.Equal("送信履歴を削除しますか？", Dialogs.NextMessage())
         Assert.Equal(1, history.lv送信履歴一覧.Items.Count)
         Assert.Equal("b", DecryptString(Settings.Instance.SendedMails.Cast(Of String)().Single(), "study").Split(":"c)(4))
     End Sub
@@ -211,22 +211,22 @@ Public Class MailTests
                 Settings.Instance.ReceivedMails.Add(EncryptString(":date:friend@example.com:subject", "study"))
             End Sub)
         Dim offered As String() = Nothing
-        Ui.OnShown(Of Form7)(
+        Dialogs.OnShown(Of Form7)(
             Sub(f)
                 offered = f.cb一覧.Items.Cast(Of String)().ToArray()
                 f.cb一覧.SetItemChecked(1, True)
                 f.cb一覧.SetItemChecked(3, True)
-                Ui.Click(f.btn選択完了)
-                Ui.Click(f.btOK)
+                Dialogs.Click(f.btn選択完了)
+                Dialogs.Click(f.btOK)
             End Sub)
         Raise(form.txRecipient, "OnEnter", EventArgs.Empty)
         Assert.Equal({"<to@example.com>", "<to2@example.com>", "<cc@example.com>", "<friend@example.com>"}, offered)
         Assert.Equal("<to2@example.com>;<friend@example.com>;", form.txRecipient.Text)
-        Ui.OnShown(Of Form7)(
+        Dialogs.OnShown(Of Form7)(
             Sub(f)
                 f.cb一覧.SetItemChecked(0, True)
-                Ui.Click(f.btn選択完了)
-                Ui.Click(f.btキャンセル)
+                Dialogs.Click(f.btn選択完了)
+                Dialogs.Click(f.btキャンセル)
             End Sub)
         Raise(form.txCC, "OnEnter", EventArgs.Empty)
         Assert.Equal("", form.txCC.Text)
@@ -244,13 +244,13 @@ Public Class MailTests
              "Date: Tue, 15 Dec 2026 10:00:00 +0900", "", "buy")
         Dim form = OpenMailWindow(Sub() UseAccount())
         Dim listed As String()() = Nothing
-        Ui.OnShown(Of Form5)(
+        Dialogs.OnShown(Of Form5)(
             Sub(f)
                 listed = f.lv受信メール一覧.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text).ToArray()).ToArray()
                 f.lv受信メール一覧.Items(1).Selected = True
-                Ui.Click(f.btn選択)
+                Dialogs.Click(f.btn選択)
             End Sub)
-        Ui.Click(form.ToolStripMenuItem4)
+        Dialogs.Click(form.ToolStripMenuItem4)
         Assert.Equal({"spam", "Tue, 15 Dec 2026 10:00:00 +0900", "spammer@example.com", "second"}, listed(0))
         Assert.Equal({"", "Mon, 14 Dec 2026 10:00:00 +0900", "Friend <friend@example.com>", "first"}, listed(1))
         Assert.Equal(2, Settings.Instance.ReceivedMails.Count)
@@ -263,20 +263,20 @@ Public Class MailTests
 
         ' Reopened, the kept list shows; 最新化 receives again, 削除 deletes on the server and
         ' 閉じる ends the connection.
-        Ui.OnShown(Of Form5)(
+        Dialogs.OnShown(Of Form5)(
             Sub(f)
                 listed = {New String() {f.lv受信メール一覧.Items.Count.ToString()}}
-                Ui.Click(f.btn最新化)
+                Dialogs.Click(f.btn最新化)
                 f.lv受信メール一覧.Items(0).Selected = True
-                Ui.Click(f.btn削除)
-                Ui.Click(f.btn閉じる)
+                Dialogs.Click(f.btn削除)
+                Dialogs.Click(f.btn閉じる)
             End Sub)
-        Ui.Answer = DialogResult.OK
-        Ui.Click(form.ToolStripMenuItem4)
+        Dialogs.Answer = DialogResult.OK
+        Dialogs.Click(form.ToolStripMenuItem4)
         Assert.Equal("2", listed(0)(0))
-        Assert.Equal("受信メールを削除しますか？", Ui.NextMessage())
+        Assert.Equal("受信メールを削除しますか？", Dialogs.NextMessage())
         Assert.Null(popSaved)
-        Ui.Pump(Function() OnServer() = 1)
+        Dialogs.Pump(Function() OnServer() = 1)
         Assert.Equal("first", DecryptString(Settings.Instance.ReceivedMails.Cast(Of String)().Single(), "study").Split(":"c)(3))
     End Sub
 
@@ -284,27 +284,27 @@ Public Class MailTests
     Public Sub ClosingTheMainWindowEndsAKeptConnectionAndSavesTheSettings()
         Drop("1.eml", "From: a@example.com", "To: user@example.com", "Subject: only", "", "body")
         Dim form = OpenMailWindow(Sub() UseAccount())
-        Ui.Answer = DialogResult.OK
-        Ui.OnShown(Of Form5)(
+        Dialogs.Answer = DialogResult.OK
+        Dialogs.OnShown(Of Form5)(
             Sub(f)
                 f.lv受信メール一覧.Items(0).Selected = True
-                Ui.Click(f.btn削除)
+                Dialogs.Click(f.btn削除)
                 f.Close()
             End Sub)
-        Ui.Click(form.ToolStripMenuItem4)
-        Assert.Equal("受信メールを削除しますか？", Ui.NextMessage())
+        Dialogs.Click(form.ToolStripMenuItem4)
+        Assert.Equal("受信メールを削除しますか？", Dialogs.NextMessage())
         Assert.Equal(1, OnServer())
         Form8.Form8Instance.Close_Common()
-        Ui.Pump(Function() OnServer() = 0)
+        Dialogs.Pump(Function() OnServer() = 0)
         Assert.Contains("<CurrentAcount>1</CurrentAcount>", File.ReadAllText(Ui.SettingsFile()))
     End Sub
 
     <Fact>
     Public Sub WrongPasswordOrNoServerFailsTheReceipt()
         Dim form = OpenMailWindow(Sub() UseAccount(password:="wrong"))
-        Ui.OnShown(Of Form5)(Sub(f) f.Close())
-        Ui.Click(form.ToolStripMenuItem4)
-        Assert.Equal("サーバ接続失敗", Ui.NextMessage())
+        Dialogs.OnShown(Of Form5)(Sub(f) f.Close())
+        Dialogs.Click(form.ToolStripMenuItem4)
+        Assert.Equal("サーバ接続失敗", Dialogs.NextMessage())
     End Sub
 
     <Fact>
@@ -312,8 +312,8 @@ Public Class MailTests
         Dim form = OpenMailWindow(Sub() UseAccount())
         trialOver = True
         For Each item In {form.ToolStripMenuItem2, form.ToolStripMenuItem4, Form8.Form8Instance.翻訳ToolStripMenuItem}
-            Ui.Click(item)
-            Assert.Equal("試用期間が超過しました。", Ui.NextMessage())
+            Dialogs.Click(item)
+            Assert.Equal("試用期間が超過しました。", Dialogs.NextMessage())
         Next
     End Sub
 End Class

@@ -13,7 +13,7 @@ Public Class StartTests
         info.EnvironmentVariables("XDG_CONFIG_HOME") = Environment.GetEnvironmentVariable("XDG_CONFIG_HOME")
         Using p = Process.Start(info)
             Try
-                Ui.Pump(Function() p.HasExited OrElse (File.Exists(SettingsFile()) AndAlso File.ReadAllText(SettingsFile()).Contains("移行完了")))
+                Dialogs.Pump(Function() p.HasExited OrElse (File.Exists(SettingsFile()) AndAlso File.ReadAllText(SettingsFile()).Contains("移行完了")))
                 Assert.False(p.HasExited)
             Finally
                 If Not p.HasExited Then p.Kill()

@@ -1,0 +1,112 @@
+Imports System.Reflection
+
+''' <summary>
+''' Shared by the test projects: a message pump that answers the program's message boxes
+''' (recording their text), steps run on the program's dialogs, and clicks that wait for input.
+''' </summary>
+Public Module Dialogs
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The answer given to a box with more than an OK button.</summary>
+    Public Answer As DialogResult = DialogResult.No
+    Private answering As Windows.Forms.Timer
+    Private taken As Integer
+    Private ReadOnly pending As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private ReadOnly failures As New List(Of Exception)
+
+    Public Sub Reset()
+        pending.Clear()
+        failures.Clear()
+        Answer = DialogResult.No
+        ' Answers boxes also while the test thread itself waits in one (a box from a click).
+        If answering IsNot Nothing Then answering.Dispose()
+        answering = New Windows.Forms.Timer With {.Interval = 50, .Enabled = True}
+        AddHandler answering.Tick, Sub() AnswerMessageBoxes()
+        SyncLock Messages
+            Messages.Clear()
+            taken = 0
+        End SyncLock
+    End Sub
+
+    Public Sub Pump(ByVal until As Func(Of Boolean), Optional ByVal seconds As Integer = 60)
+        Dim limit = Now.AddSeconds(seconds)
+        Do Until until()
+            If failures.Count > 0 Then Throw New Exception("a step on a dialog failed", failures(0))
+            If Now > limit Then Throw New TimeoutException("waited " & seconds & " s; messages: " & String.Join(" | ", Messages) &
+                "; windows: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & If(f.Visible, "", " (hidden)"))))
+            Application.DoEvents()
+            AnswerMessageBoxes()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Pumps until the program has shown a message box more, and gives its text.</summary>
+    Public Function NextMessage(Optional ByVal seconds As Integer = 60) As String
+        Pump(Function() Messages.Count > taken, seconds)
+        taken += 1
+        Return Messages(taken - 1)
+    End Function
+
+    ''' <summary>
+    ''' Clicks once the window takes input: Mono disables every window while a dialog is open (the
+    ''' program's progress dialogs too), and a disabled item ignores the click.
+    ''' </summary>
+    Public Sub Click(ByVal item As ToolStripItem)
+        Pump(Function() item.Enabled)
+        item.PerformClick()
+    End Sub
+
+    Public Sub Click(ByVal button As ButtonBase)
+        Pump(Function() button.CanSelect)
+        CType(button, IButtonControl).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs a step on the next form of type T that is shown, also while the test waits in a dialog
+    ''' it opened (ShowDialog), and closes the form after it; steps run in the order given.
+    ''' </summary>
+    Public Sub OnShown(Of T As Form)(ByVal action As Action(Of T))
+        OnShownWhere(Function(f) TypeOf f Is T, Sub(f) action(CType(f, T)))
+    End Sub
+
+    ''' <summary>The same for the next shown form that fits a test, such as a file dialog's window.</summary>
+    Public Sub OnShownWhere(ByVal fits As Func(Of Form, Boolean), ByVal action As Action(Of Form))
+        pending.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(fits, action))
+    End Sub
+
+    Private Sub AnswerMessageBoxes()
+        ' A step waits while a message box is open (a box shown from Load would let it run before
+        ' the form's own dialog loop has started) and while a progress dialog is open (closed
+        ' after the step's form, it would leave the windows under that form disabled).
+        If pending.Count > 0 AndAlso Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm" OrElse f.GetType().Name = "Form6") Then
+            Dim [step] = pending(0)
+            Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso [step].Key(f))
+            If shown IsNot Nothing Then
+                pending.RemoveAt(0)
+                ' Run from the form's queue, not inside this tick, so that its own dialogs are answered.
+                shown.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            [step].Value.Invoke(shown)
+                        Catch ex As Exception
+                            failures.Add(ex)
+                        End Try
+                        ' A dialog that a step leaves open would hold the test for good.
+                        If shown.Visible Then shown.Close()
+                    End Sub))
+            End If
+        End If
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name <> "MessageBoxForm" OrElse f.Tag IsNot Nothing Then Continue For
+            Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
+            Dim text = CStr(f.GetType().GetField("msgbox_text", fields).GetValue(f))
+            Dim buttons = CType(f.GetType().GetField("msgbox_buttons", fields).GetValue(f), MessageBoxButtons)
+            f.Tag = "answered"
+            SyncLock Messages
+                Messages.Add(text)
+            End SyncLock
+            Dim result = If(buttons = MessageBoxButtons.OK, DialogResult.OK, Answer)
+            f.BeginInvoke(New MethodInvoker(Sub() f.DialogResult = result))
+        Next
+    End Sub
+
+End Module
