@@ -55,6 +55,21 @@ Public Module Dialogs
         item.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Clicks and gives the message box that follows. Under Mono a box shown right after another
+    ''' one now and then closes unseen; the click is then made again, up to three times.
+    ''' </summary>
+    Public Function ClickForMessage(ByVal item As ToolStripItem) As String
+        For attempt = 1 To 3
+            Click(item)
+            Try
+                Return NextMessage(5)
+            Catch ex As TimeoutException When attempt < 3
+            End Try
+        Next
+        Return Nothing
+    End Function
+
     Public Sub Click(ByVal button As ButtonBase)
         Pump(Function() button.CanSelect)
         CType(button, IButtonControl).PerformClick()
@@ -71,6 +86,20 @@ Public Module Dialogs
     ''' <summary>The same for the next shown form that fits a test, such as a file dialog's window.</summary>
     Public Sub OnShownWhere(ByVal fits As Func(Of Form, Boolean), ByVal action As Action(Of Form))
         pending.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(fits, action))
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next file dialog that shows (Mono's CommonDialog window) with a file name, as
+    ''' typed into its name box and confirmed with its Open or Save button.
+    ''' </summary>
+    Public Sub ChooseFile(ByVal file As String)
+        Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
+        OnShownWhere(Function(f) f.GetType().Name = "DialogForm",
+                     Sub(f)
+                         Dim dialog = f.GetType().GetField("owner", fields).GetValue(f)
+                         CType(GetType(FileDialog).GetField("fileNameComboBox", fields).GetValue(dialog), ComboBox).Text = file
+                         CType(GetType(FileDialog).GetField("openSaveButton", fields).GetValue(dialog), Button).PerformClick()
+                     End Sub)
     End Sub
 
     Private Sub AnswerMessageBoxes()

@@ -159,7 +159,7 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub AttachmentsAreDroppedAndTakenBack()
+    Public Sub AttachmentsAreChosenDroppedAndTakenBack()
         Dim form = OpenMailWindow()
         Dim first = Path.GetTempFileName()
         Dim second = Path.GetTempFileName()
@@ -175,6 +175,9 @@ Public Class MailTests
         Dialogs.Click(form.tsmi選択を取り消し)
         Assert.Equal("添付ファイルを取り消しますか？" & vbCrLf & first, Dialogs.NextMessage())
         Assert.Equal({second}, form.lb添付ファイル.Items.Cast(Of String)())
+        Dialogs.ChooseFile(first)
+        Dialogs.Click(form.btn添付ファイル)
+        Assert.Equal({second, first}, form.lb添付ファイル.Items.Cast(Of String)())
     End Sub
 
     <Fact>
@@ -312,8 +315,7 @@ Public Class MailTests
         Dim form = OpenMailWindow(Sub() UseAccount())
         trialOver = True
         For Each item In {form.ToolStripMenuItem2, form.ToolStripMenuItem4, Form8.Form8Instance.翻訳ToolStripMenuItem}
-            Dialogs.Click(item)
-            Assert.Equal("試用期間が超過しました。", Dialogs.NextMessage())
+            Assert.Equal("試用期間が超過しました。", Dialogs.ClickForMessage(item))
         Next
     End Sub
 End Class

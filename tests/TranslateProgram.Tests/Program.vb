@@ -51,18 +51,6 @@ Public Module Program
         Return form
     End Function
 
-    ''' <summary>Answers the next showing of a file dialog with a file name.</summary>
-    Public Sub ChooseFile(ByVal dialog As FileDialog, ByVal file As String)
-        Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim button = CType(GetType(FileDialog).GetField("openSaveButton", fields).GetValue(dialog), Button)
-        Dim name = CType(GetType(FileDialog).GetField("fileNameComboBox", fields).GetValue(dialog), ComboBox)
-        Dialogs.OnShownWhere(Function(f) f Is button.FindForm(),
-                             Sub(f)
-                                 name.Text = file
-                                 button.PerformClick()
-                             End Sub)
-    End Sub
-
     ''' <summary>The rows of ProxySetting in the test's data.pcs, fields joined by "|".</summary>
     Public Function ProxyRows() As List(Of String)
         Dim result As New List(Of String)
