@@ -38,6 +38,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub VerifyInTheMailWindowFillsTheHiddenBoxesAndSwapsThem()
+        Dim form = OpenForm1()
+        form.CB翻訳検証.Checked = True
+        form.txOrgnSubj.Text = "件名"
+        form.txOrgn.Text = "本文"
+        Dialogs.Click(form.ToolStripMenuItem5)
+        Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
+        Assert.Equal("[JA] [EN-US] 件名", form.TB件名非表示.Text)
+        Assert.Equal("[JA] [EN-US] 本文", form.TB本文非表示.Text)
+        form.RB検証後.Checked = True
+        Assert.Equal("[JA] [EN-US] 件名", form.txOrgnSubj.Text)
+        Assert.Equal("件名", form.TB件名非表示.Text)
+    End Sub
+
+    <Fact>
     Public Sub SelectionInTheMailWindow()
         Dim form = OpenForm1()
         form.txSubject.Text = "Subject line"

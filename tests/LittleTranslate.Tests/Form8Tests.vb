@@ -177,4 +177,21 @@ Public Class Form8Tests
             Assert.Equal("通信エラーなどにより翻訳が終了しました。", Dialogs.NextMessage(120))
         End Using
     End Sub
+    <Fact>
+    Public Sub HelpOpensHelpChmOfTheProgramFolderInTheViewer()
+        Dim record = Path.GetTempFileName()
+        Dim viewer = Path.Combine(Path.GetTempPath(), "viewer-" & Guid.NewGuid().ToString("N"))
+        File.WriteAllText(viewer, "#!/bin/sh" & vbLf & "echo ""$@"" >> '" & record & "'" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & viewer).WaitForExit()
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", viewer)
+        Dim main = Ui.ShowForm8()
+        Dialogs.Click(main.ヘルプToolStripMenuItem)
+        Dialogs.Pump(Function() File.ReadAllLines(record).Length = 1)
+        main.cbTargetsOfTranslate.SelectedIndex = 1
+        Dialogs.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
+        Dialogs.Click(Form1.Form1Instance.ToolStripMenuItem9)
+        Dialogs.Pump(Function() File.ReadAllLines(record).Length = 2)
+        Dim expected = Path.Combine(Application.StartupPath, "help.chm")
+        Assert.Equal({expected, expected}, File.ReadAllLines(record))
+    End Sub
 End Class
