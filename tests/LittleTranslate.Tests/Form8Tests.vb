@@ -116,7 +116,7 @@ Public Class Form8Tests
         Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
         Assert.Equal("[EN-US] Japanのtest", form.txSubject.Text)
         Dim id = CStr(用語集ID管理HashTbl.Values.Cast(Of Object)().First())
-        Assert.Equal(0, 用語集削除())
+        form.Close_Common()
         form.Dispose()
         Using client As New Net.Http.HttpClient()
             client.DefaultRequestHeaders.Add("Authorization", "DeepL-Auth-Key test")
