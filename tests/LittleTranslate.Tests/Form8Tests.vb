@@ -102,14 +102,17 @@ Public Class Form8Tests
     Public Sub GlossaryIsRegisteredUsedListedAndDeleted()
         Dim csv = Path.GetTempFileName()
         File.WriteAllText(csv, "ja,en,テスト,test" & vbLf & "ja,en,日本,Japan" & vbLf)
-        Assert.Equal(0, 用語集登録情報読み込み(csv))
-        Assert.Equal(0, 用語集登録())
-        Assert.Equal(1, 用語集ID管理HashTbl.Count)
-        Using glossary As New Form3Glossary()
-            glossary.Show()
-            Assert.Equal(2, glossary.lv用語集一覧.Items.Count)
-        End Using
         Dim form = Ui.ShowForm8()
+        Dialogs.Click(form.設定ToolStripMenuItem)
+        Dim front = Application.OpenForms.OfType(Of Form3Front)().First(Function(f) f.Visible)
+        Dialogs.ChooseFile(csv)
+        Dialogs.Click(front.btn用語集登録)
+        Assert.Equal(1, 用語集ID管理HashTbl.Count)
+        Dim listed = 0
+        Dialogs.OnShown(Of Form3Glossary)(Sub(glossary) listed = glossary.lv用語集一覧.Items.Count)
+        Dialogs.Click(front.btn用語集内容表示)
+        Assert.Equal(2, listed)
+        front.Close()
         form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
         form.txOrgnSubj.Text = "日本のテスト"
         Dialogs.Click(form.翻訳ToolStripMenuItem)
