@@ -77,6 +77,9 @@ Public Class MailTests
         Dim front = Shown(Of Form3Front)()
         Dialogs.OnShown(Of Form3Mail)(
             Sub(f)
+                Dialogs.Answer = DialogResult.Cancel
+                Dialogs.Click(f.btn設定)
+                Dialogs.Answer = DialogResult.OK
                 f.txアカウント名.Text = "個人"
                 f.txReceiveHost.Text = "127.0.0.1"
                 f.txSendHost.Text = "127.0.0.1"
@@ -89,6 +92,10 @@ Public Class MailTests
                 Dialogs.Click(f.btn設定)
             End Sub)
         Dialogs.Click(front.btnアカウント1)
+        For Each empty In {"アカウント名は省略できません。", "受信メールサーバは省略できません。", "送信メールサーバは省略できません。",
+                           "サーバ認証アカウントは省略できません。", "サーバ認証パスワードは省略できません。", "以下の設定を行いますか？"}
+            Assert.StartsWith(empty, Dialogs.NextMessage())
+        Next
         Assert.Equal("受信メールサーバポート番号には数値を指定してください。", Dialogs.NextMessage())
         Assert.Equal("送信メールサーバポート番号の指定を確認してください。（1-65535）", Dialogs.NextMessage())
         Assert.StartsWith("以下の設定を行いますか？", Dialogs.NextMessage())
