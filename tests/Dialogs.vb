@@ -12,6 +12,7 @@ Public Module Dialogs
     Private taken As Integer
     Private ReadOnly pending As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private ReadOnly failures As New List(Of Exception)
+    Private ReadOnly progressSeen As New Dictionary(Of Form, Date)
 
     Public Sub Reset()
         pending.Clear()
@@ -32,7 +33,7 @@ Public Module Dialogs
         Do Until until()
             If failures.Count > 0 Then Throw New Exception("a step on a dialog failed", failures(0))
             If Now > limit Then Throw New TimeoutException("waited " & seconds & " s; messages: " & String.Join(" | ", Messages) &
-                "; windows: " & String.Join(" | ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name & If(f.Visible, "", " (hidden)"))))
+                "; windows: " & String.Join(" | ", OpenForms().Select(Function(f) f.GetType().Name & If(f.Visible, "", " (hidden)"))))
             Application.DoEvents()
             AnswerMessageBoxes()
             Thread.Sleep(20)
@@ -53,6 +54,7 @@ Public Module Dialogs
     Public Sub Click(ByVal item As ToolStripItem)
         Pump(Function() item.Enabled)
         item.PerformClick()
+        Quiet()
     End Sub
 
     ''' <summary>
@@ -73,6 +75,20 @@ Public Module Dialogs
     Public Sub Click(ByVal button As ButtonBase)
         Pump(Function() button.CanSelect)
         CType(button, IButtonControl).PerformClick()
+        Quiet()
+    End Sub
+
+    ''' <summary>
+    ''' Pumps until no progress dialog of the program has been open for a while: Mono's Windows
+    ''' Forms (its X11 driver and libgdiplus) can deadlock or crash when another thread makes or
+    ''' draws windows at the same time.
+    ''' </summary>
+    Public Sub Quiet(Optional ByVal milliseconds As Integer = 300)
+        Dim since = Now
+        Pump(Function()
+                 If ProgressOpen() Then since = Now
+                 Return Now > since.AddMilliseconds(milliseconds)
+             End Function)
     End Sub
 
     ''' <summary>
@@ -102,13 +118,37 @@ Public Module Dialogs
                      End Sub)
     End Sub
 
+    ''' <summary>A copy of the open forms; the program's threads add and remove theirs meanwhile.</summary>
+    Public Function OpenForms() As List(Of Form)
+        Do
+            Try
+                Return Application.OpenForms.Cast(Of Form)().ToList()
+            Catch ex As InvalidOperationException
+            End Try
+        Loop
+    End Function
+
+    ''' <summary>
+    ''' Whether a progress dialog of the program (Form6) is open. Under Mono one now and then stays
+    ''' in the open forms after its thread has ended; one seen for more than 3 s counts as closed.
+    ''' </summary>
+    Public Function ProgressOpen() As Boolean
+        Dim open = False
+        For Each f In OpenForms().Where(Function(x) x.GetType().Name = "Form6" AndAlso x.Visible).ToList()
+            If Not progressSeen.ContainsKey(f) Then progressSeen(f) = Now
+            If Now < progressSeen(f).AddSeconds(3) Then open = True
+        Next
+        Return open
+    End Function
+
     Private Sub AnswerMessageBoxes()
         ' A step waits while a message box is open (a box shown from Load would let it run before
         ' the form's own dialog loop has started) and while a progress dialog is open (closed
         ' after the step's form, it would leave the windows under that form disabled).
-        If pending.Count > 0 AndAlso Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = "MessageBoxForm" OrElse f.GetType().Name = "Form6") Then
+        If pending.Count > 0 AndAlso Not ProgressOpen() AndAlso
+                Not OpenForms().Any(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm") Then
             Dim [step] = pending(0)
-            Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso [step].Key(f))
+            Dim shown = OpenForms().FirstOrDefault(Function(f) f.Visible AndAlso [step].Key(f))
             If shown IsNot Nothing Then
                 pending.RemoveAt(0)
                 ' Run from the form's queue, not inside this tick, so that its own dialogs are answered.
@@ -124,7 +164,7 @@ Public Module Dialogs
                     End Sub))
             End If
         End If
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each f As Form In OpenForms().ToList()
             If f.GetType().Name <> "MessageBoxForm" OrElse f.Tag IsNot Nothing Then Continue For
             Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
             Dim text = CStr(f.GetType().GetField("msgbox_text", fields).GetValue(f))

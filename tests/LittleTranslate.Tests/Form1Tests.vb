@@ -12,6 +12,7 @@ Public Class Form1Tests
         Dim main = Ui.ShowForm8()
         main.cbTargetsOfTranslate.SelectedIndex = 1
         Dialogs.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
+        Dialogs.Quiet()
         Dim form = Form1.Form1Instance
         form.cbTargetsOfTranslate.SelectedIndex = 0
         form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN

@@ -37,12 +37,13 @@ Public Class MailTests
         If setUp IsNot Nothing Then setUp()
         main.cbTargetsOfTranslate.SelectedIndex = 1
         Dialogs.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
+        Dialogs.Quiet()
         Return Form1.Form1Instance
     End Function
 
     Private Shared Function Shown(Of T As Form)() As T
-        Dialogs.Pump(Function() Application.OpenForms.OfType(Of T)().Any(Function(f) f.Visible))
-        Return Application.OpenForms.OfType(Of T)().First(Function(f) f.Visible)
+        Dialogs.Pump(Function() Dialogs.OpenForms().OfType(Of T)().Any(Function(f) f.Visible))
+        Return Dialogs.OpenForms().OfType(Of T)().First(Function(f) f.Visible)
     End Function
 
     Private Shared Sub Drop(ByVal name As String, ByVal ParamArray lines() As String)
@@ -305,6 +306,7 @@ Public Class MailTests
         Assert.Equal("受信メールを削除しますか？", Dialogs.NextMessage())
         Assert.Equal(1, OnServer())
         Form8.Form8Instance.Close_Common()
+        Dialogs.Quiet()
         Dialogs.Pump(Function() OnServer() = 0)
         Assert.Contains("<CurrentAcount>1</CurrentAcount>", File.ReadAllText(Ui.SettingsFile()))
     End Sub

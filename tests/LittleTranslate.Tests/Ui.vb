@@ -24,11 +24,11 @@ Public Module Ui
             server = Nothing
             ProgressStop = False
             For i = 1 To 50
-                Dim boxes = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                Dim boxes = Dialogs.OpenForms().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
                 For Each box In boxes
                     box.BeginInvoke(New MethodInvoker(Sub() box.DialogResult = DialogResult.OK))
                 Next
-                If boxes.Count = 0 AndAlso Not Application.OpenForms.OfType(Of Form6)().Any() Then Exit For
+                If boxes.Count = 0 AndAlso Not Dialogs.OpenForms().OfType(Of Form6)().Any() Then Exit For
                 Thread.Sleep(100)
             Next
         End Sub
@@ -55,14 +55,9 @@ Public Module Ui
         Module1.popSaved = Nothing
         My.MySettings.Default.DeepLServerUrl = ""
         Dialogs.Reset()
-        ' Progress dialogs of the last test close first: Mono's X11 driver can deadlock when one
-        ' thread creates a window while another maps or unmaps one.
+        ' Progress dialogs of the last test close first.
         ProgressStop = False
-        Dim quiet = Now
-        Pump(Function()
-                 If Application.OpenForms.OfType(Of Form6)().Any() Then quiet = Now
-                 Return Now > quiet.AddMilliseconds(600)
-             End Function)
+        Dialogs.Quiet(600)
     End Sub
 
     ''' <summary>Path of the settings file the program writes.</summary>
@@ -106,7 +101,7 @@ Public Module Ui
     Public Function ShowForm8() As Form8
         Dim form = New Form8()
         form.Show()
-        Pump(Function() Form8.Form8Instance Is form)
+        Dialogs.Pump(Function() Form8.Form8Instance Is form)
         Return form
     End Function
 End Module
