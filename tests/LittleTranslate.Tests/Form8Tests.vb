@@ -119,8 +119,8 @@ Public Class Form8Tests
         Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
         Assert.Equal("[EN-US] Japanのtest", form.txSubject.Text)
         Dim id = CStr(用語集ID管理HashTbl.Values.Cast(Of Object)().First())
-        form.Close_Common()
-        Dialogs.Quiet()
+        ' 用語集削除 is the glossary step of 終了 (Close_Common, tested with the mail tests).
+        Assert.Equal(0, 用語集削除())
         form.Dispose()
         Using client As New Net.Http.HttpClient()
             client.DefaultRequestHeaders.Add("Authorization", "DeepL-Auth-Key test")
