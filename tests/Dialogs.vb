@@ -128,6 +128,12 @@ Public Module Dialogs
         Loop
     End Function
 
+    ''' <summary>Waits for a visible form of type T, such as one a click shows modeless, and gives it.</summary>
+    Public Function Showing(Of T As Form)() As T
+        Pump(Function() OpenForms().OfType(Of T)().Any(Function(f) f.Visible))
+        Return OpenForms().OfType(Of T)().First(Function(f) f.Visible)
+    End Function
+
     ''' <summary>
     ''' Whether a progress dialog of the program (Form6) is open. Under Mono one now and then stays
     ''' in the open forms after its thread has ended; one seen for more than 3 s counts as closed.
@@ -164,7 +170,7 @@ Public Module Dialogs
                     End Sub))
             End If
         End If
-        For Each f As Form In OpenForms().ToList()
+        For Each f As Form In OpenForms()
             If f.GetType().Name <> "MessageBoxForm" OrElse f.Tag IsNot Nothing Then Continue For
             Dim fields = BindingFlags.NonPublic Or BindingFlags.Instance
             Dim text = CStr(f.GetType().GetField("msgbox_text", fields).GetValue(f))

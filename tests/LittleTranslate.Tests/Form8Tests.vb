@@ -104,7 +104,7 @@ Public Class Form8Tests
         File.WriteAllText(csv, "ja,en,テスト,test" & vbLf & "ja,en,日本,Japan" & vbLf)
         Dim form = Ui.ShowForm8()
         Dialogs.Click(form.設定ToolStripMenuItem)
-        Dim front = Dialogs.OpenForms().OfType(Of Form3Front)().First(Function(f) f.Visible)
+        Dim front = Dialogs.Showing(Of Form3Front)()
         Dialogs.ChooseFile(csv)
         Dialogs.Click(front.btn用語集登録)
         Assert.Equal(1, 用語集ID管理HashTbl.Count)

@@ -41,11 +41,6 @@ Public Class MailTests
         Return Form1.Form1Instance
     End Function
 
-    Private Shared Function Shown(Of T As Form)() As T
-        Dialogs.Pump(Function() Dialogs.OpenForms().OfType(Of T)().Any(Function(f) f.Visible))
-        Return Dialogs.OpenForms().OfType(Of T)().First(Function(f) f.Visible)
-    End Function
-
     Private Shared Sub Drop(ByVal name As String, ByVal ParamArray lines() As String)
         File.WriteAllText(Path.Combine(MailDir, "maildir/new", name), String.Join(vbCrLf, lines) & vbCrLf)
         ' A log on makes the server number the mail now, so that mails keep the order of dropping.
@@ -75,7 +70,7 @@ Public Class MailTests
         Settings.SaveToXmlFile()
         Dialogs.Answer = DialogResult.OK
         Dialogs.Click(main.設定ToolStripMenuItem)
-        Dim front = Shown(Of Form3Front)()
+        Dim front = Dialogs.Showing(Of Form3Front)()
         Dialogs.OnShown(Of Form3Mail)(
             Sub(f)
                 Dialogs.Answer = DialogResult.Cancel
@@ -196,7 +191,7 @@ Public Class MailTests
                 Settings.Instance.SendedMails.Add(EncryptString("20261202100000:me<me@example.com>:<to2@example.com>::b", "study"))
             End Sub)
         Dialogs.Click(form.ToolStripMenuItem3)
-        Dim history = Shown(Of Form4)()
+        Dim history = Dialogs.Showing(Of Form4)()
         Assert.Equal({"2026/12/01 09:30:00", "me<me@example.com>", "<to@example.com>", "", "Re: a"},
                      history.lv送信履歴一覧.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
         history.lv送信履歴一覧.Items(1).Selected = True
@@ -205,7 +200,7 @@ Public Class MailTests
         Assert.Equal("2026/12/02 10:00:00", form.txDeliveryTime.Text)
         Assert.Equal("送信した本文は履歴にありません。", form.txBody.Text)
         Dialogs.Click(form.ToolStripMenuItem3)
-        history = Shown(Of Form4)()
+        history = Dialogs.Showing(Of Form4)()
         history.lv送信履歴一覧.Items(0).Selected = True
         Dialogs.Answer = DialogResult.OK
         Dialogs.Click(history.btn削除)
