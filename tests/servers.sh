@@ -7,9 +7,9 @@
 # DIR is /tmp/littletranslate-mail unless given as the first argument.
 set -eu
 DIR=${1:-/tmp/littletranslate-mail}
-pkill -f "$DIR/dovecot.conf" 2>/dev/null || true
-pkill -f "aiosmtpd -n -l 127.0.0.1:10025" 2>/dev/null || true
-pkill -f "TCP-LISTEN:10013" 2>/dev/null || true
+# The ids of the servers this script started last time are kept beside DIR, and only those end.
+PIDS=$DIR.pids
+[ -f "$PIDS" ] && kill $(cat "$PIDS") 2>/dev/null || true
 for i in $(seq 50); do  # until the servers stopped above have let go of their ports
   (exec 3<>/dev/tcp/127.0.0.1/10110) 2>/dev/null || (exec 3<>/dev/tcp/127.0.0.1/10025) 2>/dev/null || break
   sleep 0.2
@@ -54,8 +54,11 @@ service pop3-login {
 }
 CONF
 setsid /usr/sbin/dovecot -F -c "$DIR/dovecot.conf" > "$DIR/dovecot.out" 2>&1 < /dev/null &
+echo $! > "$PIDS"
 setsid socat TCP-LISTEN:10013,bind=127.0.0.1,reuseaddr,fork SYSTEM:'date -u +%FT%TZ' < /dev/null > /dev/null 2>&1 &
+echo $! >> "$PIDS"
 setsid /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:10025 -c aiosmtpd.handlers.Mailbox "$DIR/smtp" > "$DIR/smtp.out" 2>&1 < /dev/null &
+echo $! >> "$PIDS"
 for i in $(seq 50); do
   (exec 3<>/dev/tcp/127.0.0.1/10110) 2>/dev/null && (exec 3<>/dev/tcp/127.0.0.1/10025) 2>/dev/null &&
     (exec 3<>/dev/tcp/127.0.0.1/10013) 2>/dev/null && exit 0

@@ -171,6 +171,10 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Form1Instance = Me
+        ' Mono gives each TextBox a ContextMenu of its own, shown instead of the ContextMenuStrip.
+        For Each box In {txOrgnSubj, txOrgn, txSubject, txBody, TB件名非表示, TB本文非表示}
+            box.ContextMenu = Nothing
+        Next
 
         With cbTargetsOfTranslate '翻訳対象
             .Items.Clear()
@@ -734,7 +738,7 @@ Public Class Form1
 
                 ' History is written only after Send returns, so a failed send leaves no history
                 ' entry.
-                SaveSendedMails(DateTime.Now.ToString("yyyyMMddHHmmss"), IIf(senderName <> "", senderName & "<" & senderMailAddress & ">", senderMailAddress), revisedRecipients, revisedCC, txSubject.Text.Trim(), txBody.Text.Trim())
+                SaveSendedMails(DateTime.Now.ToString("yyyyMMddHHmmss"), IIf(senderName <> "", senderName & "<" & senderMailAddress & ">", senderMailAddress), revisedRecipients.Replace(", " & vbCrLf, ";"), revisedCC.Replace(", " & vbCrLf, ";"), txSubject.Text.Trim(), txBody.Text.Trim())
 
                 MsgBox("メール送信しました。", MsgBoxStyle.OkOnly, "メール送信完了")
 

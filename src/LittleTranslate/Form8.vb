@@ -10,6 +10,10 @@ Public Class Form8
         ' この呼び出しは、Windows フォーム デザイナーで必要です。
         InitializeComponent()
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
+        ' Mono gives each TextBox a ContextMenu of its own, shown instead of the ContextMenuStrip.
+        For Each box In {txOrgnSubj, txOrgn, txSubject, txBody}
+            box.ContextMenu = Nothing
+        Next
     End Sub
 
     Private Sub Form8_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing

@@ -22,8 +22,9 @@ Public Class ProgressBar
         '' パラメーター表示
         f.表示Message設定(CType(msg, String))
         f.StartPosition = FormStartPosition.CenterScreen
-        ' ShowDialog runs this thread's message loop until the dialog closes.
-        f.ShowDialog()
+        ' Application.Run runs this thread's own message loop until the dialog closes, and
+        ' disables no other window (under Mono ShowDialog disables those of every thread).
+        Application.Run(f)
     End Sub
 End Class
 End Namespace

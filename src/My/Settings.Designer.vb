@@ -45,16 +45,13 @@ Namespace My
         End Property
 
         ''' <summary>The address of the DeepL server; empty means the DeepL service itself.</summary>
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property DeepLServerUrl() As String
+        Public ReadOnly Property DeepLServerUrl() As String
             Get
                 Return CType(Me("DeepLServerUrl"), String)
             End Get
-            Set(ByVal value As String)
-                Me("DeepLServerUrl") = value
-            End Set
         End Property
     End Class
 End Namespace

@@ -157,7 +157,7 @@ Public Class Form8Tests
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:18766/")
         listener.Start()
-        My.MySettings.Default.DeepLServerUrl = "http://127.0.0.1:18766"
+        My.MySettings.Default("DeepLServerUrl") = "http://127.0.0.1:18766"
         Dim translating = Tasks.Task.Run(Function() SndTRansUCommon("日本", "", INDX_LANG_JP_TO_EN, False))
         Dim c = listener.GetContext()
         Dim auth = c.Request.Headers("Authorization")
@@ -173,7 +173,7 @@ Public Class Form8Tests
 
     <Fact>
     Public Sub WithTheServerDownTheTranslationEndsWithACommunicationError()
-        My.MySettings.Default.DeepLServerUrl = "http://127.0.0.1:9"
+        My.MySettings.Default("DeepLServerUrl") = "http://127.0.0.1:9"
         Using form = Ui.ShowForm8()
             form.cbLang.SelectedIndex = INDX_LANG_JP_TO_EN
             form.txOrgnSubj.Text = "日本"

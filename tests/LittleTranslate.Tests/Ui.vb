@@ -53,7 +53,7 @@ Public Module Ui
         Module1.SendedMailsTemp = Nothing
         Module1.ReceivedMailsTemp = Nothing
         Module1.popSaved = Nothing
-        My.MySettings.Default.DeepLServerUrl = ""
+        My.MySettings.Default("DeepLServerUrl") = ""
         Dialogs.Reset()
         ' Progress dialogs of the last test close first.
         ProgressStop = False
@@ -88,7 +88,7 @@ Public Module Ui
                 End Try
             Loop
         End If
-        My.MySettings.Default.DeepLServerUrl = serverUrl
+        My.MySettings.Default("DeepLServerUrl") = serverUrl
     End Sub
 
     ''' <summary>Opens a context menu on a control, as a right click does.</summary>
