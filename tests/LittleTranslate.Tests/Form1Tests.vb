@@ -58,7 +58,7 @@ Public Class Form1Tests
         Dim form = OpenForm1()
         form.txSubject.Text = "Subject line"
         form.txSubject.Select(0, 7)
-        Ui.OpenContextMenu(form.cms選択範囲の翻訳_件名, form.txSubject)
+        Ui.OpenContextMenu(form.txSubject)
         Dialogs.Click(form.tsmi選択範囲の翻訳_件名)
         Assert.Equal("[JA] Subject", Dialogs.NextMessage())
     End Sub

@@ -84,15 +84,15 @@ Public Class Form8Tests
             form.txOrgn.Text = "日本語の本文"
             form.txBody.Text = "English body"
             form.txOrgn.Select(0, 3)
-            Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txOrgn)
+            Ui.OpenContextMenu(form.txOrgn)
             Dialogs.Click(form.tsmi選択範囲の翻訳_本文)
             Assert.Equal("[EN-US] 日本語", Dialogs.NextMessage())
             form.txBody.Select(0, 7)
-            Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
+            Ui.OpenContextMenu(form.txBody)
             Dialogs.Click(form.tsmi選択範囲の翻訳_本文)
             Assert.Equal("[JA] English", Dialogs.NextMessage())
             form.txBody.Select(0, 0)
-            Ui.OpenContextMenu(form.cms選択範囲の翻訳_本文, form.txBody)
+            Ui.OpenContextMenu(form.txBody)
             Dialogs.Click(form.tsmi選択範囲の翻訳_本文)
             Assert.Equal("翻訳を試したい箇所を選択してください。", Dialogs.NextMessage())
         End Using

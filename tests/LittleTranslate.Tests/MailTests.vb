@@ -117,7 +117,7 @@ Public Class MailTests
         Dim attached = Path.Combine(Path.GetTempPath(), "添付.txt")
         File.WriteAllText(attached, "attached text")
         form.txSender.Text = "差出人<from@example.com>"
-        form.txRecipient.Text = "宛先<to@example.com>; <to2@example.com>;"
+        form.txRecipient.Text = "宛先<to@example.com>;<to2@example.com>;"
         form.txCC.Text = "<cc@example.com>;"
         form.txSubject.Text = "Re: test"
         form.txBody.Text = "本文"
@@ -134,8 +134,12 @@ Public Class MailTests
         Assert.Equal("本文", sent.TextBody.Trim())
         Assert.Equal("添付.txt", sent.Attachments.Single().ContentDisposition.FileName)
         Dim kept = SendedMailsTemp.Cast(Of String)().Single().Split(":"c)
-        Assert.Equal({"差出人<from@example.com>", "宛先<to@example.com>, " & vbCrLf & " <to2@example.com>", "<cc@example.com>", "Re" & vbNullChar & " test", "本文"}, kept.Skip(1))
+        Assert.Equal({"差出人<from@example.com>", "宛先<to@example.com>;<to2@example.com>", "<cc@example.com>", "Re" & vbNullChar & " test", "本文"}, kept.Skip(1))
         Assert.Equal(String.Join(":", kept), DecryptString(Settings.Instance.SendedMails(0), "study"))
+        Dim offered As String() = Nothing
+        Dialogs.OnShown(Of Form7)(Sub(f) offered = f.cb一覧.Items.Cast(Of String)().ToArray())
+        Raise(form.txRecipient, "OnEnter", EventArgs.Empty)
+        Assert.Equal({"宛先<to@example.com>", "<to2@example.com>", "<cc@example.com>"}, offered)
     End Sub
 
     <Fact>
@@ -174,7 +178,7 @@ Public Class MailTests
         Assert.Equal({first, second}, form.lb添付ファイル.Items.Cast(Of String)())
         form.lb添付ファイル.SelectedIndex = 0
         Dialogs.Answer = DialogResult.OK
-        Ui.OpenContextMenu(form.lb添付ファイル.ContextMenuStrip, form.lb添付ファイル)
+        Ui.OpenContextMenu(form.lb添付ファイル)
         Dialogs.Click(form.tsmi選択を取り消し)
         Assert.Equal("添付ファイルを取り消しますか？" & vbCrLf & first, Dialogs.NextMessage())
         Assert.Equal({second}, form.lb添付ファイル.Items.Cast(Of String)())
@@ -287,7 +291,7 @@ Public Class MailTests
     End Sub
 
     <Fact>
-    Public Sub ClosingTheMainWindowEndsAKeptConnectionAndSavesTheSettings()
+    Public Sub ExitEndsAKeptConnectionSavesTheSettingsAndClosesTheMainWindow()
         Drop("1.eml", "From: a@example.com", "To: user@example.com", "Subject: only", "", "body")
         Dim form = OpenMailWindow(Sub() UseAccount())
         Dialogs.Answer = DialogResult.OK
@@ -300,8 +304,9 @@ Public Class MailTests
         Dialogs.Click(form.ToolStripMenuItem4)
         Assert.Equal("受信メールを削除しますか？", Dialogs.NextMessage())
         Assert.Equal(1, OnServer())
-        Form8.Form8Instance.Close_Common()
-        Dialogs.Quiet()
+        Dim main = Form8.Form8Instance
+        Dialogs.Click(main.終了ToolStripMenuItem)
+        Assert.True(main.IsDisposed)
         Dialogs.Pump(Function() OnServer() = 0)
         Assert.Contains("<CurrentAcount>1</CurrentAcount>", File.ReadAllText(Ui.SettingsFile()))
     End Sub
@@ -309,7 +314,7 @@ Public Class MailTests
     <Fact>
     Public Sub WrongPasswordOrNoServerFailsTheReceipt()
         Dim form = OpenMailWindow(Sub() UseAccount(password:="wrong"))
-        Dialogs.OnShown(Of Form5)(Sub(f) f.Close())
+        Dialogs.OnShown(Of Form5)(Sub(f) Dialogs.Click(f.btn閉じる))
         Dialogs.Click(form.ToolStripMenuItem4)
         Assert.Equal("サーバ接続失敗", Dialogs.NextMessage())
     End Sub

@@ -91,10 +91,14 @@ Public Module Ui
         My.MySettings.Default("DeepLServerUrl") = serverUrl
     End Sub
 
-    ''' <summary>Opens a context menu on a control, as a right click does.</summary>
-    Public Sub OpenContextMenu(ByVal menu As ContextMenuStrip, ByVal control As Control)
-        menu.GetType().GetMethod("SetSourceControl", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(menu, {control})
-        menu.Show(control, 0, 0)
+    ''' <summary>
+    ''' Opens a control's context menu as a right click does under Mono: WM_CONTEXTMENU (0x7B) to
+    ''' the control's window procedure, at a point inside it.
+    ''' </summary>
+    Public Sub OpenContextMenu(ByVal control As Control)
+        Dim at = control.PointToScreen(New Drawing.Point(2, 2))
+        Dim m = Message.Create(control.Handle, &H7B, control.Handle, New IntPtr(at.Y << 16 Or at.X))
+        GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {m})
     End Sub
 
     ''' <summary>Shows Form8 as the program's start does, and waits until it has loaded.</summary>
