@@ -314,7 +314,7 @@ Public Class MailTests
     <Fact>
     Public Sub WrongPasswordOrNoServerFailsTheReceipt()
         Dim form = OpenMailWindow(Sub() UseAccount(password:="wrong"))
-        Dialogs.OnShown(Of Form5)(Sub(f) Dialogs.Click(f.btn閉じる))
+        Dialogs.OnShown(Of Form5)(Sub(f) f.Close())
         Dialogs.Click(form.ToolStripMenuItem4)
         Assert.Equal("サーバ接続失敗", Dialogs.NextMessage())
     End Sub
