@@ -48,8 +48,8 @@ Public Module Dialogs
     End Function
 
     ''' <summary>
-    ''' Clicks once the window takes input: Mono disables every window while a dialog is open (the
-    ''' program's progress dialogs too), and a disabled item ignores the click.
+    ''' Clicks once the window takes input: Mono disables every window while a dialog shown with
+    ''' ShowDialog is open, and a disabled item ignores the click.
     ''' </summary>
     Public Sub Click(ByVal item As ToolStripItem)
         Pump(Function() item.Enabled)
@@ -149,8 +149,8 @@ Public Module Dialogs
 
     Private Sub AnswerMessageBoxes()
         ' A step waits while a message box is open (a box shown from Load would let it run before
-        ' the form's own dialog loop has started) and while a progress dialog is open (closed
-        ' after the step's form, it would leave the windows under that form disabled).
+        ' the form's own dialog loop has started) and while a progress dialog is open (Mono's
+        ' drawing libraries can crash when its thread and this one draw at once).
         If pending.Count > 0 AndAlso Not ProgressOpen() AndAlso
                 Not OpenForms().Any(Function(f) f.Visible AndAlso f.GetType().Name = "MessageBoxForm") Then
             Dim [step] = pending(0)
