@@ -10,6 +10,7 @@ Public Class ProgressBar
     Public Shared Sub Main(ByVal msg As String)
 
         Dim t As New Thread(AddressOf ShowMessageForm)
+        t.IsBackground = True
         'パラメーター渡し
         t.Start(CObj(msg))
     End Sub
