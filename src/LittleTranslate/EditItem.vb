@@ -76,7 +76,7 @@ Public Class EditItem
                         Dim txBodyReverse As String = ""
 
                         ' 逆翻訳(件名)
-                        If form.txSubject.Text IsNot "" Then
+                        If form.txSubject.Text <> "" Then
                             ' Reading is False, so back-translations are never read aloud.
                             rtn = 汎用翻訳(form.txSubject.Text, txSubjectReverse, lang2, False)  '逆翻訳
                         Else
@@ -87,7 +87,7 @@ Public Class EditItem
 
                         If rtn = 0 Then
                             ' 逆翻訳(本文)
-                            If form.txBody.Text IsNot "" Then
+                            If form.txBody.Text <> "" Then
                                 rtn = 汎用翻訳(form.txBody.Text, txBodyReverse, lang2, False)  '逆翻訳
                             Else
                                 rtn = 0

@@ -39,14 +39,14 @@ Public Class EditItemTranOnly
                         Dim backLang As Integer = Module1.逆方向翻訳言語ToFrom検索(Me.lang)
                         Dim text As String = ""
                         Dim text2 As String = ""
-                        If Me.form.txSubject.Text IsNot "" Then
+                        If Me.form.txSubject.Text <> "" Then
                             ' Reading is False here, so the back translation is never read aloud.
                             i = 汎用翻訳(Me.form.txSubject.Text, text, backLang, False)
                         Else
                             i = 0
                         End If
                         If i = 0 Then
-                            If Me.form.txBody.Text IsNot "" Then
+                            If Me.form.txBody.Text <> "" Then
                                 i = 汎用翻訳(Me.form.txBody.Text, text2, backLang, False)
                             Else
                                 i = 0

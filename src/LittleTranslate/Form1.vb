@@ -727,9 +727,10 @@ Public Class Form1
                 If Settings.Instance.SslSendUse Then
                     mailSender.EnableSsl = True
                 End If
-                ' The timeout is 3000 ms. A server that takes longer makes Send throw, and the
-                ' mail is treated as not sent.
-                mailSender.Timeout = 3000
+                ' The timeout is 100000 ms, the framework's default, so a mail with attachments
+                ' over a slow link is still sent. A server that takes longer makes Send throw, and
+                ' the mail is treated as not sent.
+                mailSender.Timeout = 100000
 
                 ' 送信...
                 mailSender.Send(msg)
@@ -840,7 +841,7 @@ Public Class Form1
                 Else
                     txBody.Font = New Font(txBody.Font.FontFamily, txBody.Font.Size + 1)
                 End If
-            Else
+            ElseIf txBox.Font.Size > 1 Then
                 If txBox.Name = "txOrgn" Then
                     txOrgn.Font = New Font(txOrgn.Font.FontFamily, txOrgn.Font.Size - 1)
                 Else
@@ -854,6 +855,7 @@ Public Class Form1
         'テストもしくは検証のため入出力を入れ換えて再翻訳する。
 
         If CB翻訳検証.Checked() = True Then
+            点滅回数 = 0
             TE翻訳検証点滅.Enabled = True '点滅による警告を開始する
         Else
             SplitContainer25.Panel2.BackColor = Color.LightSteelBlue

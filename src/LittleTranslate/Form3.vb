@@ -16,9 +16,9 @@ Public Class Form3
 
     Private Sub 登録_Click(sender As Object, e As EventArgs)
         Dim setFl As Boolean
-        ' Option Compare Text makes this check case-insensitive, so a key changed only in letter
-        ' case is not saved; an empty box keeps the stored key.
-        If Me.txAuthKey.Text <> "" And Settings.Instance.AuthKey <> Me.txAuthKey.Text Then
+        ' The keys are compared ordinally, so a key changed only in letter case is saved; an empty
+        ' box keeps the stored key.
+        If Me.txAuthKey.Text <> "" And String.CompareOrdinal(Settings.Instance.AuthKey, Me.txAuthKey.Text) <> 0 Then
             Settings.Instance.AuthKey = Me.txAuthKey.Text
             setFl = True
         End If

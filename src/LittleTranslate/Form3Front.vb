@@ -48,6 +48,7 @@ Public Class Form3Front
         Form3Mail.Owner = Me
         ' ShowDialog blocks until Form3Mail closes, so the caption below reflects the edited name.
         Form3Mail.ShowDialog()
+        Form3Mail.Dispose()
 
         '=========================================
         Dim MailSetting = Settings.Instance
@@ -280,6 +281,7 @@ Public Class Form3Front
                     }
         Form3Glossary.Owner = Me
         Form3Glossary.ShowDialog()
+        Form3Glossary.Dispose()
 
         Me.Show()
 
@@ -296,6 +298,7 @@ Public Class Form3Front
                     }
         Form3.Owner = Me
         Form3.ShowDialog()
+        Form3.Dispose()
 
         Me.Show()
     End Sub

@@ -44,7 +44,7 @@ Partial Public Class Form3Mail
             loSettings = Nothing
         Catch ex As Exception
             MsgBox("メールサーバ情報を復号化する際に異常検出しました。" & vbCrLf & "再度、設定を行ってください。")
-            Settings.Instance.SendSrvCredPassword = ""
+            If _SelectedAcount = "1" Then Settings.Instance.SendSrvCredPassword1 = "" Else Settings.Instance.SendSrvCredPassword2 = ""
         End Try
     End Sub
 
@@ -52,21 +52,26 @@ Partial Public Class Form3Mail
 
         If txアカウント名.Text = "" Then
             MsgBox("アカウント名は省略できません。" & vbCrLf & "設定例： 個人用のアカウント", , "入力エラー")
+            Exit Sub
         Else
             If txアカウント名.Text.Length > 15 Then
                 MsgBox("アカウント名は任意の１５文字以内でつけてください。" & vbCrLf & "設定例： 個人用のアカウント", , "入力エラー")
+                Exit Sub
             End If
         End If
         If txReceiveHost.Text = "" Then
             MsgBox("受信メールサーバは省略できません。" & vbCrLf & "設定例： mail.co.jp", , "入力エラー")
+            Exit Sub
         End If
         If txSendHost.Text = "" Then
             MsgBox("送信メールサーバは省略できません。" & vbCrLf & "設定例： mail.co.jp", , "入力エラー")
+            Exit Sub
         End If
         If txReceivePort.Text <> "" Then
             Try
-                If (Integer.Parse(txReceivePort.Text) < 0) Or (Integer.Parse(txReceivePort.Text) > 65535) Then
+                If (Integer.Parse(txReceivePort.Text) < 1) Or (Integer.Parse(txReceivePort.Text) > 65535) Then
                     MsgBox("受信メールサーバポート番号の指定を確認してください。（1-65535）", , "入力エラー")
+                    Exit Sub
                 End If
             Catch ex As Exception
                 MsgBox("受信メールサーバポート番号には数値を指定してください。", , "入力エラー")
@@ -77,8 +82,9 @@ Partial Public Class Form3Mail
 
         If txSendPort.Text <> "" Then
             Try
-                If (Integer.Parse(txSendPort.Text) < 0) Or (Integer.Parse(txSendPort.Text) > 65535) Then
+                If (Integer.Parse(txSendPort.Text) < 1) Or (Integer.Parse(txSendPort.Text) > 65535) Then
                     MsgBox("送信メールサーバポート番号の指定を確認してください。（1-65535）", , "入力エラー")
+                    Exit Sub
                 End If
             Catch ex As Exception
                 MsgBox("送信メールサーバポート番号には数値を指定してください。", , "入力エラー")
@@ -90,10 +96,12 @@ Partial Public Class Form3Mail
 
         If txSendSrvCredAccount.Text = "" Then
             MsgBox("サーバ認証アカウントは省略できません。", , "入力エラー")
+            Exit Sub
         End If
 
         If txSendSrvCredPassword.Text = "" Then
             MsgBox("サーバ認証パスワードは省略できません。", , "入力エラー")
+            Exit Sub
         End If
 
 

@@ -47,13 +47,13 @@ Public Class Form5
             Exit Sub
         End Try
 
-        Dim serverAddress As IPAddress
-        serverAddress = Dns.GetHostEntry(receivehost).AddressList(0)
-
-        Dim logon As New BasicPopLogon(account, password)
         Dim pop As PopClient = Nothing
 
         Try
+            Dim serverAddress As IPAddress
+            serverAddress = Dns.GetHostEntry(receivehost).AddressList(0)
+
+            Dim logon As New BasicPopLogon(account, password)
             If Not popSaved Is Nothing Then
                 popSaved.Close()
                 popSaved = Nothing
@@ -162,12 +162,12 @@ Public Class Form5
 
         ProgressStop = True '停止を要求する
         progBar.Main("　　メール受信しています...")
-        Dim serverAddress As IPAddress
-        serverAddress = Dns.GetHostEntry(receivehost).AddressList(0)
-
-        Dim logon As New BasicPopLogon(account, password)
-
         Try
+            Dim serverAddress As IPAddress
+            serverAddress = Dns.GetHostEntry(receivehost).AddressList(0)
+
+            Dim logon As New BasicPopLogon(account, password)
+
             If Not popSaved Is Nothing Then
                 popSaved.Close()
             End If
@@ -217,7 +217,7 @@ Public Class Form5
         Catch ex As Exception
             '存在する場合は閉じる
             ProgressStop = False 'キャンセル動作終了
-            popSaved.Close()
+            popSaved?.Close()
             popSaved = Nothing
             MsgBox("メール受信中にエラーが発生しました。", 0 + 0, "受信中の異常発生")
             MsgBox(ex.Message, 0 + 0, "受信中の異常発生")
@@ -242,7 +242,7 @@ Public Class Form5
                     ReceivedMailsTemp.Add(buf)
                     Dim arr() As String = buf.Split(":"c)
 
-                    lv受信メール一覧.Items.Add(New ListViewItem(New String() {arr(0), arr(1).Replace(ChrW(0), ":"c), arr(2), arr(3).Replace(ChrW(0), ":"c)}))
+                    lv受信メール一覧.Items.Add(New ListViewItem(New String() {arr(0), arr(1).Replace(ChrW(0), ":"c), arr(2).Replace(ChrW(0), ":"c), arr(3).Replace(ChrW(0), ":"c)}))
                 Next
                 tbメール受信件数.Text = .ReceivedMails.Count.ToString & " 件の着信"
                 mailcount = .ReceivedMails.Count
@@ -251,7 +251,7 @@ Public Class Form5
         Else
             For Each buf In ReceivedMailsTemp
                 Dim arr() As String = buf.Split(":"c)
-                lv受信メール一覧.Items.Add(New ListViewItem(New String() {arr(0), arr(1).Replace(ChrW(0), ":"c), arr(2), arr(3).Replace(ChrW(0), ":"c)}))
+                lv受信メール一覧.Items.Add(New ListViewItem(New String() {arr(0), arr(1).Replace(ChrW(0), ":"c), arr(2).Replace(ChrW(0), ":"c), arr(3).Replace(ChrW(0), ":"c)}))
             Next
             tbメール受信件数.Text = ReceivedMailsTemp.Count.ToString & " 件の着信"
             mailcount = ReceivedMailsTemp.Count
@@ -273,7 +273,7 @@ Public Class Form5
                 enc = 件名.Replace(":"c, ChrW(0))
             End If
 
-            Dim line As String = 種類 + ":" + 送信日時.Replace(":"c, ChrW(0)) + ":" + 送信者 + ":" + enc
+            Dim line As String = 種類 + ":" + 送信日時.Replace(":"c, ChrW(0)) + ":" + 送信者.Replace(":"c, ChrW(0)) + ":" + enc
             .ReceivedMails.Insert(0, Module1.EncryptString(line, "study")) '暗号化して格納
 
             ReceivedMailsTemp.Insert(0, line + ":" + 受信インデックス.ToString)

@@ -145,7 +145,7 @@ Public Class Form7
         Dim RE As New Regex("([^<>;:,]*)<([^>]+)>")
         For Each rec_Mail In ReceivedMailsTemp    '受信履歴から差出人の「アドレス部分」を取り出す（重複を除いて）
             ' In received entries, field 2 holds the sender.
-            Dim 差出人 As String = rec_Mail.Split(":")(2)
+            Dim 差出人 As String = rec_Mail.Split(":")(2).Replace(ChrW(0), ":"c)
             If RE.Match(差出人).Success = False Then    'ユーザー名が無い場合は　＜＞ １個だけ
                 差出人 = "<" & 差出人 & ">"
             End If

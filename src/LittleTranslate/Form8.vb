@@ -510,7 +510,7 @@ Public Class Form8
         Dim tbox As TextBox = CType(sender, TextBox)
 
         ' Only Ctrl alone zooms. Ctrl+Shift does not match. Each wheel event changes the size by
-        ' 1pt, and the Font constructor needs a size above zero.
+        ' 1pt, and the Font constructor needs a size above zero, so a size of 1pt or less is kept.
         If Control.ModifierKeys = Keys.Control Then
             If e.Delta > 0 Then
                 If tbox.Name = "txOrgn" Then
@@ -518,7 +518,7 @@ Public Class Form8
                 Else
                     txBody.Font = New System.Drawing.Font(txBody.Font.FontFamily, txBody.Font.Size + 1)
                 End If
-            Else
+            ElseIf tbox.Font.Size > 1 Then
                 If tbox.Name = "txOrgn" Then
                     txOrgn.Font = New System.Drawing.Font(txOrgn.Font.FontFamily, txOrgn.Font.Size - 1)
                 Else
@@ -532,6 +532,7 @@ Public Class Form8
 
         If CB翻訳検証.Checked = True Then
             ' The timer ticks every 3000 ms and toggles the verify panel colour.
+            点滅回数 = 0
             TE翻訳検証点滅.Enabled = True
         Else
             ' The colour is reset here because the timer may have stopped on White.

@@ -692,6 +692,8 @@ Module Module1
                             task.Wait()
                             Using response As HttpResponseMessage = task.Result
                                 ' --- Response --- '
+                                ' An error status throws here and is reported below, so no empty ID is recorded.
+                                response.EnsureSuccessStatusCode()
                                 Using task2 = response.Content.ReadAsStringAsync()
                                     task2.Wait()
                                     Using ms2 As New MemoryStream(Encoding.UTF8.GetBytes(task2.Result))

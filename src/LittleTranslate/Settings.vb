@@ -495,8 +495,12 @@ Public Class Settings
         Dim reader As New StreamReader(settingPath, New UTF8Encoding(False))
         Dim serializer As New XmlSerializer(GetType(Settings))
 
-        Dim o As Object = serializer.Deserialize(reader)
-        reader.Close()
+        Dim o As Object
+        Try
+            o = serializer.Deserialize(reader)
+        Finally
+            reader.Close()
+        End Try
         Instance = CType(o, Settings)
 
     End Sub

@@ -164,7 +164,7 @@ L0:
 
     Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
         SaveFileDialog1.Filter = "Text File (*.txt)|*.txt|RTF File (*.rtf)|*.rtf"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         Dim filename As String = SaveFileDialog1.FileName
         If filename = "" Then Exit Sub
 
@@ -267,7 +267,7 @@ L0:
 
     Private Sub cmdopen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdopen.Click
         OpenFileDialog1.Filter = "Text File (*.txt)|*.txt|RTF File (*.rtf)|*.rtf"
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then OpenFileDialog1.FileName = ""
         Dim filename As String = OpenFileDialog1.FileName
         If filename = "" Then Exit Sub
 

@@ -198,7 +198,7 @@ Partial Public Class FrmDevnagType
         ' typed with it. Layout A0000409 is selected again after the file is written.
         Module1.SwitchKeyboardLang("00000409")
         SaveFileDialog1.Filter = "Text Documents (*.txt)|*.txt"
-        SaveFileDialog1.ShowDialog()
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         Dim FileName As String = SaveFileDialog1.FileName
         If isitevaluation Then
             MsgBox("This feature is not available in evaluation software. For using all features of software, order full software and get license key for activation of full software.", MsgBoxStyle.OkOnly, "Wellarix Unicode Devnagari - Message")

@@ -33,9 +33,9 @@ namespace Translate
             this.Translate = this.Id = String.Empty;
             foreach (char c in source)
             { 
-                // Only the first '=' splits key from text; later '=' characters are dropped, so "a
-                // = b=c" gives text "bc".
-                if (c == '=')
+                // Only the first '=' splits key from text; later '=' characters stay in the text, so
+                // "a = b=c" gives text "b=c".
+                if (c == '=' && !emergve)
                 { 
                     emergve = true;
                     continue;

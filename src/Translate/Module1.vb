@@ -418,10 +418,10 @@ err2:
             'otherwise, buffer the selected layout
             buf = New String(Chr(0), 9)
             Dim strID As String : strID = strLangID & vbNullChar
-            buf = LoadKeyboardLayout(strID, KLF_ACTIVATE)
+            Call LoadKeyboardLayout(strID, KLF_ACTIVATE)
 
             Call GetKeyboardLayoutName(buf)
-            If buf = strLangID Then
+            If buf = strLangID & vbNullChar Then
                 SwitchKeyboardLang = True
             End If
         End If

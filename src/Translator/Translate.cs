@@ -31,9 +31,9 @@ namespace Translator
     /// </example>
     public static String Simplified2Traditional(String strSimplified)
     {
-      // Locale ID 0 makes StrConv use the current system locale rather than a fixed Chinese one,
-      // so the result depends on the machine's locale settings.
-      return Strings.StrConv(strSimplified, VbStrConv.TraditionalChinese, 0);
+      // Locale ID 2052 (Chinese, PRC) makes the conversion independent of the machine's locale,
+      // which need not be Chinese.
+      return Strings.StrConv(strSimplified, VbStrConv.TraditionalChinese, 2052);
     }
     /// <summary>
     /// 半角→全角
@@ -52,8 +52,8 @@ namespace Translator
     /// <returns>简体字符串</returns>
     public static String Traditional2Simplified(String strTraditional)
     {
-      // Like Simplified2Traditional, this passes locale 0, so the system locale applies.
-      return Strings.StrConv(strTraditional, VbStrConv.SimplifiedChinese, 0);
+      // Like Simplified2Traditional, this passes the Chinese locale 2052.
+      return Strings.StrConv(strTraditional, VbStrConv.SimplifiedChinese, 2052);
     }
   }//class
 }//namespace

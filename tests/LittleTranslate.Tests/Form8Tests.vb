@@ -105,6 +105,15 @@ Public Class Form8Tests
         Dim form = Ui.ShowForm8()
         Dialogs.Click(form.設定ToolStripMenuItem)
         Dim front = Dialogs.Showing(Of Form3Front)()
+        ' An error status of the service (here the stand-in's 404 for an unknown path) is reported
+        ' and records no ID.
+        Dim server = My.MySettings.Default.DeepLServerUrl
+        My.MySettings.Default("DeepLServerUrl") = server & "/none"
+        Dialogs.ChooseFile(csv)
+        Dialogs.Click(front.btn用語集登録)
+        Assert.StartsWith("エラーが発生しました:（用語集登録API呼び出し）", Dialogs.NextMessage())
+        Assert.Equal(0, 用語集ID管理HashTbl.Count)
+        My.MySettings.Default("DeepLServerUrl") = server
         Dialogs.ChooseFile(csv)
         Dialogs.Click(front.btn用語集登録)
         Assert.Equal(1, 用語集ID管理HashTbl.Count)
@@ -169,6 +178,22 @@ Public Class Form8Tests
         Assert.Equal(0, translating.Result)
         listener.Stop()
         Assert.Equal("DeepL-Auth-Key my-key:fx", auth)
+    End Sub
+
+    <Fact>
+    Public Sub CtrlWheelSizesTheBodyTextAndKeepsItAboveZero()
+        Dim form = Ui.ShowForm8()
+        Dim size = form.txOrgn.Font.Size
+        Ui.CtrlWheel(form.txOrgn, 120)
+        Assert.Equal(size + 1, form.txOrgn.Font.Size)
+        form.cbTargetsOfTranslate.SelectedIndex = 1
+        Dialogs.Pump(Function() Form1.Form1Instance IsNot Nothing AndAlso Form1.Form1Instance.Visible)
+        For Each box In {form.txBody, Form1.Form1Instance.txOrgn}
+            For i = 1 To 30
+                Ui.CtrlWheel(box, -120)
+            Next
+            Assert.InRange(box.Font.Size, 0.1F, 1.0F)
+        Next
     End Sub
 
     <Fact>

@@ -73,27 +73,32 @@ Public Class MailTests
         Dim front = Dialogs.Showing(Of Form3Front)()
         Dialogs.OnShown(Of Form3Mail)(
             Sub(f)
-                Dialogs.Answer = DialogResult.Cancel
-                Dialogs.Click(f.btn設定)
-                Dialogs.Answer = DialogResult.OK
-                f.txアカウント名.Text = "個人"
-                f.txReceiveHost.Text = "127.0.0.1"
-                f.txSendHost.Text = "127.0.0.1"
+                ' Each empty field is refused in turn, without the confirmation.
+                Dim fields = {f.txアカウント名, f.txReceiveHost, f.txSendHost, f.txSendSrvCredAccount, f.txSendSrvCredPassword}
+                Dim values = {"個人", "127.0.0.1", "127.0.0.1", "user", "secret"}
+                For i = 0 To fields.Length - 1
+                    Dialogs.Click(f.btn設定)
+                    fields(i).Text = values(i)
+                Next
                 f.txReceivePort.Text = "pop"
-                f.txSendSrvCredAccount.Text = "user"
-                f.txSendSrvCredPassword.Text = "secret"
                 Dialogs.Click(f.btn設定)
                 f.txReceivePort.Text = "10110"
                 f.txSendPort.Text = "70000"
                 Dialogs.Click(f.btn設定)
+                f.txSendPort.Text = ""
+                Dialogs.Answer = DialogResult.Cancel
+                Dialogs.Click(f.btn設定)
+                Dialogs.Answer = DialogResult.OK
+                Dialogs.Click(f.btn設定)
             End Sub)
         Dialogs.Click(front.btnアカウント1)
         For Each empty In {"アカウント名は省略できません。", "受信メールサーバは省略できません。", "送信メールサーバは省略できません。",
-                           "サーバ認証アカウントは省略できません。", "サーバ認証パスワードは省略できません。", "以下の設定を行いますか？"}
+                           "サーバ認証アカウントは省略できません。", "サーバ認証パスワードは省略できません。"}
             Assert.StartsWith(empty, Dialogs.NextMessage())
         Next
         Assert.Equal("受信メールサーバポート番号には数値を指定してください。", Dialogs.NextMessage())
         Assert.Equal("送信メールサーバポート番号の指定を確認してください。（1-65535）", Dialogs.NextMessage())
+        Assert.StartsWith("以下の設定を行いますか？", Dialogs.NextMessage())
         Assert.StartsWith("以下の設定を行いますか？", Dialogs.NextMessage())
         Assert.Equal("個人", front.btnアカウント1.Text)
         With Settings.Instance
@@ -244,7 +249,7 @@ Public Class MailTests
 
     <Fact>
     Public Sub MailsAreReceivedListedChosenAndDeleted()
-        Drop("1.eml", "From: Friend <friend@example.com>", "To: user@example.com", "Cc: cc@example.com",
+        Drop("1.eml", "From: ""Friend: Sales"" <friend@example.com>", "To: user@example.com", "Cc: cc@example.com",
              "Subject: first", "Date: Mon, 14 Dec 2026 10:00:00 +0900", "MIME-Version: 1.0",
              "Content-Type: multipart/mixed; boundary=""b""", "", "--b", "Content-Type: text/plain", "",
              "hello", "--b", "Content-Type: text/plain", "Content-Disposition: attachment; filename=""note.txt""", "",
@@ -262,9 +267,9 @@ Public Class MailTests
             End Sub)
         Dialogs.Click(form.ToolStripMenuItem4)
         Assert.Equal({"spam", "Tue, 15 Dec 2026 10:00:00 +0900", "spammer@example.com", "second"}, listed(0))
-        Assert.Equal({"", "Mon, 14 Dec 2026 10:00:00 +0900", "Friend <friend@example.com>", "first"}, listed(1))
+        Assert.Equal({"", "Mon, 14 Dec 2026 10:00:00 +0900", """Friend: Sales"" <friend@example.com>", "first"}, listed(1))
         Assert.Equal(2, Settings.Instance.ReceivedMails.Count)
-        Assert.Equal("Friend <friend@example.com>", form.txSender.Text)
+        Assert.Equal("""Friend: Sales"" <friend@example.com>", form.txSender.Text)
         Assert.Equal("cc@example.com", form.txCC.Text)
         Assert.Equal("first", form.txOrgnSubj.Text)
         Assert.Equal("hello", form.txOrgn.Text.Trim())
@@ -275,7 +280,7 @@ Public Class MailTests
         ' 閉じる ends the connection.
         Dialogs.OnShown(Of Form5)(
             Sub(f)
-                listed = {New String() {f.lv受信メール一覧.Items.Count.ToString()}}
+                listed = {New String() {f.lv受信メール一覧.Items.Count.ToString(), f.lv受信メール一覧.Items(1).SubItems(2).Text}}
                 Dialogs.Click(f.btn最新化)
                 f.lv受信メール一覧.Items(0).Selected = True
                 Dialogs.Click(f.btn削除)
@@ -283,7 +288,7 @@ Public Class MailTests
             End Sub)
         Dialogs.Answer = DialogResult.OK
         Dialogs.Click(form.ToolStripMenuItem4)
-        Assert.Equal("2", listed(0)(0))
+        Assert.Equal({"2", """Friend: Sales"" <friend@example.com>"}, listed(0))
         Assert.Equal("受信メールを削除しますか？", Dialogs.NextMessage())
         Assert.Null(popSaved)
         Dialogs.Pump(Function() OnServer() = 1)
@@ -317,6 +322,26 @@ Public Class MailTests
         Dialogs.OnShown(Of Form5)(Sub(f) f.Close())
         Dialogs.Click(form.ToolStripMenuItem4)
         Assert.Equal("サーバ接続失敗", Dialogs.NextMessage())
+    End Sub
+
+    <Fact>
+    Public Sub AnUnknownHostFailsTheChoiceAndTheReceiptWithAMessage()
+        Dim form = OpenMailWindow(
+            Sub()
+                UseAccount()
+                Settings.Instance.ReceiveHost = "nohost.invalid"
+                Settings.Instance.ReceivedMails.Add(EncryptString(":date:friend@example.com:subject", "study"))
+            End Sub)
+        Dialogs.OnShown(Of Form5)(
+            Sub(f)
+                f.lv受信メール一覧.Items(0).Selected = True
+                Dialogs.Click(f.btn選択)
+                Dialogs.Click(f.btn最新化)
+            End Sub)
+        Dialogs.Click(form.ToolStripMenuItem4)
+        Assert.Equal("メール受信中にエラーが発生しました。", Dialogs.NextMessage())
+        Assert.Equal("メール受信中にエラーが発生しました。", Dialogs.NextMessage())
+        Assert.Null(popSaved)
     End Sub
 
     <Fact>

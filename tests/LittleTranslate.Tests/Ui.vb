@@ -101,6 +101,22 @@ Public Module Ui
         GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {m})
     End Sub
 
+    ''' <summary>
+    ''' Turns the mouse wheel over a control with Ctrl held: Ctrl is marked down in the key table of
+    ''' Mono's X11 driver, and WM_MOUSEWHEEL (0x20A) goes to the control's window procedure.
+    ''' </summary>
+    Public Sub CtrlWheel(ByVal control As Control, ByVal delta As Integer)
+        Dim keyboard = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim keys = CType(keyboard.GetType().GetField("key_state_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(keyboard), Byte())
+        keys(&H11) = &H80
+        Try
+            Dim m = Message.Create(control.Handle, &H20A, New IntPtr(delta << 16), IntPtr.Zero)
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {m})
+        Finally
+            keys(&H11) = 0
+        End Try
+    End Sub
+
     ''' <summary>Shows Form8 as the program's start does, and waits until it has loaded.</summary>
     Public Function ShowForm8() As Form8
         Dim form = New Form8()

@@ -76,7 +76,7 @@ public class TranslateTests
     {
         var item = new Translate.Item(" a = b=c ", "form");
         Assert.Equal("a", item.Id);
-        Assert.Equal("bc", item.Translate);
+        Assert.Equal("b=c", item.Translate);
         Assert.Equal("form", item.Type);
         Assert.Equal("abc", new Translate.Item("abc", "x").Id);
     }

@@ -73,6 +73,12 @@ Public Class TranslatorTests
         Dialogs.Click(form.cmdopen)
         Assert.StartsWith("This feature is not available in evaluation software.", Dialogs.NextMessage())
         Assert.Equal("", form.RichTextBox1.Text)
+        ' Cancelled, the dialogs do not take the last file again: nothing is refused.
+        For Each button In {form.CmdSave, form.cmdopen}
+            Dialogs.OnShownWhere(Function(f) f.GetType().Name = "DialogForm", Sub(f) f.Close())
+            Dialogs.Click(button)
+        Next
+        Assert.Equal(2, Dialogs.Messages.Count)
         Dim about = ""
         Dialogs.OnShown(Of Form4)(Sub(f) about = f.LblAbout.Text)
         Dialogs.Click(form.CmdAbout)
