@@ -29,18 +29,18 @@ namespace Translate
 
         private void ParseString(string source)
         {
-            bool emergve = false;
+            bool separatorFound = false;
             this.Translate = this.Id = String.Empty;
             foreach (char c in source)
             { 
                 // Only the first '=' splits key from text; later '=' characters stay in the text, so
                 // "a = b=c" gives text "b=c".
-                if (c == '=' && !emergve)
+                if (c == '=' && !separatorFound)
                 { 
-                    emergve = true;
+                    separatorFound = true;
                     continue;
                 }
-                if (!emergve) { this.Id += c; }
+                if (!separatorFound) { this.Id += c; }
                 else
                 { 
                    this.Translate += c;
