@@ -123,13 +123,13 @@ Partial Public Class FrmDevnagType
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        ' 00000409 is the US English keyboard layout.
-        SwitchKeyboardLang("00000409")
+        ' LANG_ENGLISH (00000409) is the US English keyboard layout.
+        SwitchKeyboardLang(LANG_ENGLISH)
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        ' Selects layout A0000409, the same layout that is selected again after saving.
-        SwitchKeyboardLang("A0000409")
+        ' Selects the DEVNAGARI layout (A0000409), the same layout that is selected again after saving.
+        SwitchKeyboardLang(DEVNAGARI)
     End Sub
 
     Private Sub cmdclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdclose.Click
@@ -137,13 +137,13 @@ Partial Public Class FrmDevnagType
     End Sub
 
     Private Sub DomainUpDown1_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DomainUpDown1.SelectedItemChanged
-        Dim FonSze As Single
+        Dim fontSize As Single
         ' The item text is converted to Single using the current culture. Text that is not a
         ' number throws InvalidCastException.
-        FonSze = DomainUpDown1.Text
+        fontSize = DomainUpDown1.Text
         ' Only the size changes here. The family, style and unit are carried over from the current
         ' font.
-        RichTextBox1.Font = New Font(RichTextBox1.Font.Name, FonSze, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
+        RichTextBox1.Font = New Font(RichTextBox1.Font.Name, fontSize, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
     End Sub
 
     Private Sub cmdhelp_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdhelp.Click
@@ -157,29 +157,29 @@ Partial Public Class FrmDevnagType
     End Sub
 
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
-        Dim FonSze As Single
-        FonSze = DomainUpDown1.Text
+        Dim fontSize As Single
+        fontSize = DomainUpDown1.Text
         ' The family is read from the radio button's own font, so each button is drawn in the font
         ' it selects. The size comes from DomainUpDown1, and the style and unit from the current
         ' font.
-        RichTextBox1.Font = New Font(RadioButton4.Font.Name, FonSze, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
+        RichTextBox1.Font = New Font(RadioButton4.Font.Name, fontSize, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
-        Dim FonSze As Single
-        FonSze = DomainUpDown1.Text
-        RichTextBox1.Font = New Font(RadioButton5.Font.Name, FonSze, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
+        Dim fontSize As Single
+        fontSize = DomainUpDown1.Text
+        RichTextBox1.Font = New Font(RadioButton5.Font.Name, fontSize, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
     End Sub
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
-        Dim FonSze As Single
-        FonSze = DomainUpDown1.Text
-        RichTextBox1.Font = New Font(RadioButton3.Font.Name, FonSze, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
+        Dim fontSize As Single
+        fontSize = DomainUpDown1.Text
+        RichTextBox1.Font = New Font(RadioButton3.Font.Name, fontSize, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
 
     End Sub
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
-        Dim FonSze As Single
-        FonSze = DomainUpDown1.Text
-        RichTextBox1.Font = New Font(RadioButton6.Font.Name, FonSze, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
+        Dim fontSize As Single
+        fontSize = DomainUpDown1.Text
+        RichTextBox1.Font = New Font(RadioButton6.Font.Name, fontSize, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
 
     End Sub
 
@@ -188,15 +188,15 @@ Partial Public Class FrmDevnagType
     End Sub
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
-        Dim FonSze As Single
-        FonSze = DomainUpDown1.Text
-        RichTextBox1.Font = New Font(RadioButton7.Font.Name, FonSze, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
+        Dim fontSize As Single
+        fontSize = DomainUpDown1.Text
+        RichTextBox1.Font = New Font(RadioButton7.Font.Name, fontSize, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
     End Sub
 
     Private Sub cmdsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsave.Click
-        ' Layout 00000409 (US English) is selected while the dialog is open, so the file name is
-        ' typed with it. Layout A0000409 is selected again after the file is written.
-        Module1.SwitchKeyboardLang("00000409")
+        ' Layout LANG_ENGLISH (US English) is selected while the dialog is open, so the file name is
+        ' typed with it. Layout DEVNAGARI is selected again after the file is written.
+        Module1.SwitchKeyboardLang(LANG_ENGLISH)
         SaveFileDialog1.Filter = "Text Documents (*.txt)|*.txt"
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then SaveFileDialog1.FileName = ""
         Dim FileName As String = SaveFileDialog1.FileName
@@ -211,7 +211,7 @@ Partial Public Class FrmDevnagType
             System.IO.File.WriteAllText(FileName, RichTextBox1.Text, System.Text.Encoding.Unicode)
         End If
 
-        Module1.SwitchKeyboardLang("A0000409")
+        Module1.SwitchKeyboardLang(DEVNAGARI)
     End Sub
 
     Private Sub CmdInstallIME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdInstallIME.Click

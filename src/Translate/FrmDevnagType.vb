@@ -33,7 +33,7 @@ Partial Public Class FrmDevnagType
     ''' Evaluation limits are applied before the font and keyboard setup. Every later step runs in
     ''' both modes.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmDevnagType_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If isitevaluation Then
 
             ' The changed title is the only window-level sign of evaluation mode; the full version
@@ -61,7 +61,7 @@ Partial Public Class FrmDevnagType
         ' current font so existing bold or italic and the measurement unit stay the same.
         RichTextBox1.Font = New Font(RadioButton3.Font.Name, fsize, RichTextBox1.Font.Style, RichTextBox1.Font.Unit)
         'change the keyboard
-        SwitchKeyboardLang("A0000409")
+        SwitchKeyboardLang(DEVNAGARI)
 
     End Sub
     ''' <summary>
