@@ -4,7 +4,7 @@ Namespace Translate
 Public Class ClassTranslate
     Public Shared Function TranslateData(objDB As CDBUtil, objCnn As MySqlConnection, langID As Integer) As IList(Of DataRow)
         Dim ds1 As New DataSet()
-        Dim dt As New DataTable()
+        Dim dt As DataTable
         Dim lst1 As IList(Of DataRow)
 
 

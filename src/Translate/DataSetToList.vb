@@ -1,7 +1,4 @@
-Imports POSMySQL.POSControl
-Imports MySql.Data.MySqlClient
 Imports System.Reflection
-Imports System.Data.SqlClient
 
 #Region "DataSetToList"
 
@@ -64,13 +61,7 @@ Public Class DataSetToList
                 Dim prop As PropertyInfo = objType.GetProperty(column.ColumnName, _
                 BindingFlags.IgnoreCase Or BindingFlags.Public Or BindingFlags.Instance)
 
-                Try
-                    Dim value = row(column.ColumnName)
-
-                    prop.SetValue(obj, value, Nothing)
-                Catch e As Exception
-                    Throw
-                End Try
+                prop.SetValue(obj, row(column.ColumnName), Nothing)
             Next
         End If
 

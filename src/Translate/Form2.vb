@@ -83,7 +83,7 @@ Public Class Form2
             Exit Sub
         End If
         Label12.Text = ""
-        Dim ot As New TranslateClient("")
+        Dim translator As New TranslateClient("")
         ' The radio buttons share GroupBox1, so at most one of these branches runs. Empty input in
         ' any branch does nothing and shows no message.
         If RadioButton1.Checked = True Then
@@ -93,7 +93,7 @@ Public Class Form2
                 RichTextBox2.Text = ""
                 Label12.Visible = True
                 Label12.Text = "Please wait translation is in process _ _ "
-                RichTextBox2.Text = ot.Translate(RichTextBox1.Text, "en", "hi")
+                RichTextBox2.Text = translator.Translate(RichTextBox1.Text, "en", "hi")
                 Label12.Text = "Translation is completed."
             End If
 
@@ -104,7 +104,7 @@ Public Class Form2
                 RichTextBox2.Text = ""
                 Label12.Visible = True
                 Label12.Text = "Please wait translation is in process _ _ "
-                RichTextBox2.Text = ot.Translate(RichTextBox1.Text, "hi", "en")
+                RichTextBox2.Text = translator.Translate(RichTextBox1.Text, "hi", "en")
                 Label12.Text = "Translation is completed."
 
             End If
@@ -145,7 +145,7 @@ Public Class Form2
                 cmd.Dispose()
                 Label12.Visible = True
                 Label12.Text = "Please wait translation is in process _ _ "
-                RichTextBox2.Text = ot.Translate(RichTextBox1.Text, langfrom, langto)
+                RichTextBox2.Text = translator.Translate(RichTextBox1.Text, langfrom, langto)
                 Label12.Text = "Translation is completed."
             End If
         End If

@@ -1,7 +1,5 @@
 Imports System.Data.OleDb
 Imports System.Net
-Imports System.Net.WebRequestMethods
-Imports System.Net.WebRequest
 
 
 Namespace Translate
