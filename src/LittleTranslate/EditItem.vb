@@ -46,7 +46,7 @@ Public Class EditItem
                 ''Outlookで選択中のメールの場合
 
                 ' 宛先
-                SetRecipent(objItem, form)
+                SetRecipient(objItem, form)
                 ' CC
                 SetCC(objItem, form)
                 ' 送信者
@@ -127,7 +127,7 @@ Public Class EditItem
             If rtn = 0 Then
                 MsgBox("翻訳が終了しました。", MsgBoxStyle.OkOnly, "通知")
 
-            ElseIf rtn = 3 Then
+            ElseIf rtn = ERR_BREAK Then
                 MsgBox("翻訳を中止しました。", MsgBoxStyle.OkOnly, "通知")
 
             Else
@@ -145,7 +145,7 @@ Public Class EditItem
 
     End Sub
     '【メール】
-    Private Shared Sub SetRecipent(ByVal objItem As Microsoft.Office.Interop.Outlook._MailItem, form As Form1)
+    Private Shared Sub SetRecipient(ByVal objItem As Microsoft.Office.Interop.Outlook._MailItem, form As Form1)
         ' 1 and 2 are Outlook's olTo and olCC values of Recipient.Type.
         Const olTo = 1     '宛先
         Const DispName = ""
@@ -264,7 +264,7 @@ Public Class EditItem
         End If
 
         ' On stop, any partial text is still appended to the body box.
-        If rtn = 3 And trword.Length > 0 Then
+        If rtn = ERR_BREAK And trword.Length > 0 Then
             ' 中止 -> デバッグのため全部表示
             SetTextTxBody(trword, form)
         End If
@@ -305,10 +305,10 @@ Public Class EditItem
     ''' Waits in 10 ms sleeps until Now passes the limit, so the wait can overrun by up to about one
     ''' step. Do…Loop While sleeps at least once, even for 0 or a negative value.
     ''' </summary>
-    Private Shared Sub Pause(ByVal PauseMiriTime As Single)
+    Private Shared Sub Pause(ByVal pauseMilliseconds As Single)
         '一時停止用
         Dim StartTime As Date = Now
-        Dim Limit As Date = StartTime.AddMilliseconds(PauseMiriTime)
+        Dim Limit As Date = StartTime.AddMilliseconds(pauseMilliseconds)
         Do
             Thread.Sleep(10)
         Loop While Now.CompareTo(Limit) < 0
@@ -487,7 +487,7 @@ Public Class EditItem
             Dim arrStr() As String = ShousaiStr.Split(objHTTP_TRANSE_STATEMENT_SEPARATOR(Lang))
 
 
-            Dim refClass3 As New Class3
+            Dim refQuoteMarks As New QuoteMarks
 
             ' 正規表現
             Dim rExCRLF As New System.Text.RegularExpressions.Regex("^(\r\n)+$")       '改行のみ
@@ -517,7 +517,7 @@ Public Class EditItem
                 Dim s_restored As String
 
                 ' 本文引用符号解析（変換）
-                decoRemoveBFTrWord = refClass3.exec本文引用解析変換(s_bf_trword)
+                decoRemoveBFTrWord = refQuoteMarks.exec本文引用解析変換(s_bf_trword)
 
                 ' Empty or newline-only pieces are shown untranslated. They skip the pause and the
                 ' stop check, and they leave rtn unchanged.
@@ -551,7 +551,7 @@ Public Class EditItem
                         ' 正常終了:
 
                         ' 本文復元
-                        s_restored = refClass3.exec本文引用解析復元(trword)
+                        s_restored = refQuoteMarks.exec本文引用解析復元(trword)
 
                         ' Each piece is appended with its own vbCrLf, so the translation keeps one
                         ' line per piece.
@@ -573,7 +573,7 @@ Public Class EditItem
                     ' Stop is checked only after a piece has finished. The remaining pieces are
                     ' skipped and 3 is returned.
                     If breakLoop Then
-                        SndTRansDeepLTest = 3
+                        SndTRansDeepLTest = ERR_BREAK
                         Exit Function
                     End If
 
@@ -633,7 +633,7 @@ Public Class EditItem
         Dim response As WebResponse = Nothing
         Dim stmRes As Stream = Nothing
         Dim srReader As StreamReader = Nothing
-        Dim resXLM_txt As String
+        Dim resXML_txt As String
         Dim dom, strNode, ret_txt As Object
         Dim ibgn, iend As Integer
         Dim ret_txt_strCOM As String
@@ -748,14 +748,14 @@ Public Class EditItem
             stmRes = response.GetResponseStream()
             srReader = New StreamReader(stmRes, enc)
 
-            resXLM_txt = srReader.ReadToEnd()
+            resXML_txt = srReader.ReadToEnd()
 
 
             'レスポンスはxml形式なのでパース
             dom = CreateObject("MSXML2.DOMDocument")
             ' Keeps the parser from fetching external resources named in the response.
             dom.resolveExternals = False
-            dom.LoadXML(resXLM_txt)
+            dom.LoadXML(resXML_txt)
 
             'stringタグを調べる
             strNode = dom.getElementsByTagName("string")

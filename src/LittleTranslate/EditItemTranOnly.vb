@@ -78,7 +78,7 @@ Public Class EditItemTranOnly
             ' communication error.
             If i = 0 Then
                 MsgBox("翻訳が終了しました。", , "通知")
-            ElseIf i = 3 Then
+            ElseIf i = ERR_BREAK Then
                 MsgBox("翻訳を中止しました。", , "通知")
             Else
                 MsgBox("通信エラーなどにより翻訳が終了しました。", , "通知")
@@ -94,16 +94,12 @@ Public Class EditItemTranOnly
     Private Shared Function SetSubject(objItem As Microsoft.Office.Interop.Outlook._MailItem, form As Form8, Lang As Integer, Reading As Boolean) As Integer
         SetTextTxOrgnSubj(objItem.Subject, form)
 
-        Dim rc As Integer
-        rc = SndTRansSbj(objItem.Subject, form, Lang, Reading)
-        Return rc
+        Return SndTRansSbj(objItem.Subject, form, Lang, Reading)
     End Function
     Private Shared Function SndTRansIf(objItem As Microsoft.Office.Interop.Outlook._MailItem, form As Form8, Lang As Integer, Reading As Boolean) As Integer
         SetTextTxOrgn(objItem.Body, form)
 
-        Dim rc As Integer
-        rc = SndTRans(objItem.Body, form, Lang, Reading)
-        Return rc
+        Return SndTRans(objItem.Body, form, Lang, Reading)
     End Function
 
     ''' <summary>
@@ -111,24 +107,24 @@ Public Class EditItemTranOnly
     ''' from 汎用翻訳 unchanged.
     ''' </summary>
     Private Shared Function SndTRans(ByVal str As String, ByVal form As Form8, ByVal Lang As Integer, ByVal Reading As Boolean) As Integer
-        Dim Retuncode As Integer
+        Dim returnCode As Integer
         Dim text As String
-        Dim soundDeepLFrom As New HTTP_TRANSE_LANG_FRTO
+        Dim objHTTP_TRANSE_LANG_FRTO As New HTTP_TRANSE_LANG_FRTO
         If str = "" Then
-            Retuncode = 0
+            returnCode = 0
         Else
             text = ""
             Dim i As Integer = 汎用翻訳(str, text, Lang, Reading)
             If i = 0 Then
                 SetTextTxBody(text, form)
-                If Reading Then Module1.SoundSpeakNew(text, soundDeepLFrom.getValueTo(Lang))
+                If Reading Then Module1.SoundSpeakNew(text, objHTTP_TRANSE_LANG_FRTO.getValueTo(Lang))
             End If
-            If i = 3 And text.Length > 0 Then '読み上げ系統のエラーの場合でも翻訳が完了していればテキストボックスはアップデートする。
+            If i = ERR_BREAK And text.Length > 0 Then '読み上げ系統のエラーの場合でも翻訳が完了していればテキストボックスはアップデートする。
                 SetTextTxBody(text, form)
             End If
-            Retuncode = i
+            returnCode = i
         End If
-        Return Retuncode
+        Return returnCode
     End Function
 
     ''' <summary>
@@ -136,21 +132,21 @@ Public Class EditItemTranOnly
     ''' partial result with code 3 is dropped.
     ''' </summary>
     Private Shared Function SndTRansSbj(ByVal str As String, ByVal form As Form8, ByVal Lang As Integer, ByVal Reading As Boolean) As Integer
-        Dim Retuncode As Integer
+        Dim returnCode As Integer
         Dim text As String
-        Dim soundDeepLFrom As New HTTP_TRANSE_LANG_FRTO
+        Dim objHTTP_TRANSE_LANG_FRTO As New HTTP_TRANSE_LANG_FRTO
         If str = "" Then
-            Retuncode = 0
+            returnCode = 0
         Else
             text = ""
             Dim i As Integer = Module1.SndTRansUCommon(str, text, Lang, Reading)
             If i = 0 Then
                 SetTextTxSubject(text, form)
-                If Reading Then Module1.SoundSpeakNew(text, soundDeepLFrom.getValueTo(Lang))
+                If Reading Then Module1.SoundSpeakNew(text, objHTTP_TRANSE_LANG_FRTO.getValueTo(Lang))
             End If
-            Retuncode = i
+            returnCode = i
         End If
-        Return Retuncode
+        Return returnCode
     End Function
 
     ''' <summary>

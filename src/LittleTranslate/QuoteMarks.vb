@@ -3,7 +3,7 @@ Namespace LittleTranslate
 ''' Takes the quote marks ("&gt;" and the spaces after them) off the start of a body piece before
 ''' translation, and puts the same marks back on the translated piece.
 ''' </summary>
-Public Class Class3
+Public Class QuoteMarks
     Private 引用符号 As String = ""
 
     Public Function exec本文引用解析変換(ByVal s As String) As String
