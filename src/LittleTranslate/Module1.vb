@@ -284,28 +284,28 @@ Module Module1
     ''' </summary>
     Public Sub shapeFormRound(ByRef obj As Object)
 
-        Dim radian As Integer = 10 'rounded corners is 10 pixels
+        Dim radius As Integer = 10 'rounded corners is 10 pixels
 
         Dim gpbShape As New GraphicsPath()
 
         ' Top-Left Corner
-        gpbShape.AddPie(0, 0, radian * 2, radian * 2, 180, 90)
+        gpbShape.AddPie(0, 0, radius * 2, radius * 2, 180, 90)
 
         ' Top-Right Corner
-        gpbShape.AddPie(obj.Width - (radian * 2), 0, radian * 2, radian * 2, 270, 90)
+        gpbShape.AddPie(obj.Width - (radius * 2), 0, radius * 2, radius * 2, 270, 90)
 
         ' Bottom-Right Corner
-        gpbShape.AddPie(obj.Width - (radian * 2), obj.Height - (radian * 2), radian * 2, radian * 2, 0, 90)
+        gpbShape.AddPie(obj.Width - (radius * 2), obj.Height - (radius * 2), radius * 2, radius * 2, 0, 90)
 
         ' Bottom-Left Corner
-        gpbShape.AddPie(0, obj.Height - (radian * 2), radian * 2, radian * 2, 90, 90)
+        gpbShape.AddPie(0, obj.Height - (radius * 2), radius * 2, radius * 2, 90, 90)
 
         ' Central Column
-        gpbShape.AddRectangle(New Rectangle(radian, 0, obj.Width - (radian * 2), obj.Height))
+        gpbShape.AddRectangle(New Rectangle(radius, 0, obj.Width - (radius * 2), obj.Height))
 
         ' Central Row
-        gpbShape.AddRectangle(New Rectangle(0, radian, radian, obj.Height - (radian * 2))) ' Left Side
-        gpbShape.AddRectangle(New Rectangle(obj.Width - radian, radian, radian, obj.Height - (radian * 2))) ' Right Side
+        gpbShape.AddRectangle(New Rectangle(0, radius, radius, obj.Height - (radius * 2))) ' Left Side
+        gpbShape.AddRectangle(New Rectangle(obj.Width - radius, radius, radius, obj.Height - (radius * 2))) ' Right Side
 
         obj.Region = New Region(gpbShape)
 
@@ -315,20 +315,20 @@ Module Module1
     '--- ボタンを丸くする関数
     ' 第1引数      :「button」:ボタンをオブジェクト
     ' 第2, 第3引数     :「x, y」:ボタンの左上座標
-    ' 第4引数     :「radius」:ボタンの角の半径
-    Public Sub shapeボタン丸く(ByRef obj As Object, x As Integer, y As Integer, radian As Integer)
+    ' 第4引数     :「diameter」:ボタンの円の直径
+    Public Sub shapeボタン丸く(ByRef obj As Object, x As Integer, y As Integer, diameter As Integer)
 
         With obj
-            ' The control becomes radian + 15 square, with a circle of diameter radian at (7, 7).
+            ' The control becomes diameter + 15 square, with a circle of that diameter at (7, 7).
             ' For example, 30 gives a 45×45 control and a circle from 7 to 37.
-            .SetBounds(x, y, radian + 15, radian + 15)
+            .SetBounds(x, y, diameter + 15, diameter + 15)
             .BackColor = Color.LightGray
 
             Dim gpbShape As New GraphicsPath()
             gpbShape.AddEllipse(New Rectangle(7, _
                                               7, _
-                                              radian, _
-                                              radian))
+                                              diameter, _
+                                              diameter))
 
             .Region = New Region(gpbShape)
 
@@ -723,7 +723,6 @@ Module Module1
 
         ' Stops at the first failed delete. 用語集ID管理HashTbl is not cleared here.
         For Each tblItem As DictionaryEntry In 用語集ID管理HashTbl
-            Dim tblKey As String() = tblItem.Key
             If Not DelRequest(tblItem.Value) = 0 Then
                 MsgBox("エラーが発生しました:（用語集削除API呼び出し）：",, "用語集削除中の異常発生")
                 Return 1
@@ -766,10 +765,10 @@ Module Module1
     ''' </summary>
     Public Function 汎用翻訳(ByVal word As String, ByRef Trans As String, ByVal lang As Integer, ByVal Reading As Boolean) As Integer
 
-        Dim HTTP_TRANS_LANGE As New HTTP_TRANSE_LANG_FRTO
-        Dim HTTP_TRANSE_BREAK As New HTTP_TRANSE_STATEMENT_SEPARATOR
+        Dim objHTTP_TRANSE_LANG_FRTO As New HTTP_TRANSE_LANG_FRTO
+        Dim objHTTP_TRANSE_STATEMENT_SEPARATOR As New HTTP_TRANSE_STATEMENT_SEPARATOR
         Dim statementSeparator As String
-        statementSeparator = HTTP_TRANSE_BREAK.getValue(lang)
+        statementSeparator = objHTTP_TRANSE_STATEMENT_SEPARATOR.getValue(lang)
 
         Try
             Dim deeplkey As String
@@ -786,8 +785,8 @@ Module Module1
             }
 
             Dim langPair(1) As String
-            langPair(0) = HTTP_TRANS_LANGE.getValueFrom(lang)
-            langPair(1) = HTTP_TRANS_LANGE.getValueTo(lang)
+            langPair(0) = objHTTP_TRANSE_LANG_FRTO.getValueFrom(lang)
+            langPair(1) = objHTTP_TRANSE_LANG_FRTO.getValueTo(lang)
             Dim glossary_id As String = ""
             ' Glossary keys are String() arrays, and a Hashtable matches array keys by reference,
             ' so a newly built {from, to} array never finds an entry; the keys are scanned and
@@ -805,13 +804,13 @@ Module Module1
 
                     Dim translate As Task(Of TextResult)
                     If String.IsNullOrEmpty(glossary_id) Then
-                        translate = translator.TranslateTextAsync(temp, HTTP_TRANS_LANGE.getValueFrom(lang), HTTP_TRANS_LANGE.getValueTo(lang))
+                        translate = translator.TranslateTextAsync(temp, objHTTP_TRANSE_LANG_FRTO.getValueFrom(lang), objHTTP_TRANSE_LANG_FRTO.getValueTo(lang))
                     Else
                         ' Only the glossary ID is known here; the other fields are filled with
                         ' empty values.
                         Dim glossary As New GlossaryInfo(glossary_id, Nothing, True, Nothing, Nothing, DateTime.MinValue, 0)
                         Dim translateOption As New TextTranslateOptions(glossary)
-                        translate = translator.TranslateTextAsync(temp, HTTP_TRANS_LANGE.getValueFrom(lang), HTTP_TRANS_LANGE.getValueTo(lang), translateOption)
+                        translate = translator.TranslateTextAsync(temp, objHTTP_TRANSE_LANG_FRTO.getValueFrom(lang), objHTTP_TRANSE_LANG_FRTO.getValueTo(lang), translateOption)
                     End If
                     translate.Wait()
                     Dim result = translate.Result
@@ -820,12 +819,12 @@ Module Module1
                     Trans = Trans & result.ToString()
                     translate.Dispose()
 
-                    Pause(&H64) ' 0.1秒間の処理中断を行ってウェイトする
+                    Pause(100) ' 0.1秒間の処理中断を行ってウェイトする
                     If breakLoop Then
                         ' breakLoop is consumed here so the next translation is not cancelled
                         ' straight away.
                         breakLoop = False
-                        Return 3
+                        Return ERR_BREAK
                     End If
                 Next
             End Using
@@ -843,7 +842,7 @@ Module Module1
     ''' Sends the whole text in one request, with no splitting.
     ''' </summary>
     Public Function SndTRansUCommon(ByVal word As String, ByRef Trans As String, ByVal lang As Integer, ByVal Reading As Boolean) As Integer
-        Dim HTTP_TRANS_LANGE As New HTTP_TRANSE_LANG_FRTO
+        Dim objHTTP_TRANSE_LANG_FRTO As New HTTP_TRANSE_LANG_FRTO
 
         Try
             Dim deeplkey As String
@@ -859,8 +858,8 @@ Module Module1
                 .ServerUrl = If(My.Settings.DeepLServerUrl = "", Nothing, My.Settings.DeepLServerUrl)
             }
             Dim langPair(1) As String
-            langPair(0) = HTTP_TRANS_LANGE.getValueFrom(lang)
-            langPair(1) = HTTP_TRANS_LANGE.getValueTo(lang)
+            langPair(0) = objHTTP_TRANSE_LANG_FRTO.getValueFrom(lang)
+            langPair(1) = objHTTP_TRANSE_LANG_FRTO.getValueTo(lang)
             Dim glossary_id As String = ""
             For Each tblItem As String() In 用語集ID管理HashTbl.Keys
                 If tblItem(0).Equals(langPair(0)) And tblItem(1).Equals(langPair(1)) Then
@@ -872,11 +871,11 @@ Module Module1
             Dim translate As Task(Of TextResult)
             Dim translator As New Translator(deeplkey, transOptions)
             If String.IsNullOrEmpty(glossary_id) Then
-                translate = translator.TranslateTextAsync(word, HTTP_TRANS_LANGE.getValueFrom(lang), HTTP_TRANS_LANGE.getValueTo(lang))
+                translate = translator.TranslateTextAsync(word, objHTTP_TRANSE_LANG_FRTO.getValueFrom(lang), objHTTP_TRANSE_LANG_FRTO.getValueTo(lang))
             Else
                 Dim glossary As New GlossaryInfo(glossary_id, Nothing, True, Nothing, Nothing, DateTime.MinValue, 0)
                 Dim translateOption As New TextTranslateOptions(glossary)
-                translate = translator.TranslateTextAsync(word, HTTP_TRANS_LANGE.getValueFrom(lang), HTTP_TRANS_LANGE.getValueTo(lang), translateOption)
+                translate = translator.TranslateTextAsync(word, objHTTP_TRANSE_LANG_FRTO.getValueFrom(lang), objHTTP_TRANSE_LANG_FRTO.getValueTo(lang), translateOption)
             End If
             translate.Wait()
             Dim result = translate.Result
@@ -957,12 +956,11 @@ Module Module1
     End Function
     ''' <summary>
     ''' Blocks the calling thread in 10 ms sleeps, so the wait can overrun by up to about 10 ms.
-    ''' PauseMiriTime is in milliseconds.
     ''' </summary>
-    Public Sub Pause(ByVal PauseMiriTime As Single)
+    Public Sub Pause(ByVal pauseMilliseconds As Single)
 
         Dim dtStartTime As DateTime = Now
-        Dim dtEndTime As DateTime = dtStartTime.AddMilliseconds(PauseMiriTime)
+        Dim dtEndTime As DateTime = dtStartTime.AddMilliseconds(pauseMilliseconds)
 
         Do
             System.Threading.Thread.Sleep(10)

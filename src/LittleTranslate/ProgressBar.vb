@@ -12,7 +12,7 @@ Public Class ProgressBar
         Dim t As New Thread(AddressOf ShowMessageForm)
         t.IsBackground = True
         'パラメーター渡し
-        t.Start(CObj(msg))
+        t.Start(msg)
     End Sub
 
     ''' <summary>
