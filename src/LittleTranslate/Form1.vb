@@ -154,12 +154,12 @@ Public Class Form1
         Dim 送信履歴本体 As String = 送信日時 + ":" + 送信者 + ":" + 宛先 + ":" + ＣＣ + ":" + revisedsubj + ":" + revisedBody
         ' The key string must match the one DecryptString gets in Form1_Load, or history saved
         ' before a change can no longer be read.
-        Dim EncrypysendedLines = EncryptString(送信履歴本体, "study")
+        Dim encryptedSendedLine = EncryptString(送信履歴本体, "study")
 
         ' The settings list keeps the encrypted line and SendedMailsTemp keeps the plain one. Both
         ' are added together so the in-memory list matches what Form1_Load would decrypt on the
         ' next start.
-        mySettings.SendedMails.Add(EncrypysendedLines)
+        mySettings.SendedMails.Add(encryptedSendedLine)
         SendedMailsTemp.Add(送信履歴本体)
 
         Settings.SaveToXmlFile()
@@ -384,21 +384,21 @@ Public Class Form1
             Exit Sub
         End If
 
-        Dim trgoxt = CType(sender, ToolStripMenuItem).Owner
-        Dim selectedTextControl As Control = DirectCast(trgoxt, ContextMenuStrip).SourceControl
-        Dim isSlected As Boolean = True
+        Dim ownerMenu = CType(sender, ToolStripMenuItem).Owner
+        Dim selectedTextControl As Control = DirectCast(ownerMenu, ContextMenuStrip).SourceControl
+        Dim isSelected As Boolean = True
         Dim selectedText As String = ""
 
         Select Case selectedTextControl.Name
             Case "txOrgnSubj"
                 If txOrgnSubj.SelectionLength() = 0 Then
-                    isSlected = False
+                    isSelected = False
                 Else
                     selectedText = txOrgnSubj.SelectedText()
                 End If
             Case "txSubject"
                 If txSubject.SelectionLength() = 0 Then
-                    isSlected = False
+                    isSelected = False
                 Else
                     selectedText = txSubject.SelectedText()
                     ' Text selected on the translated side is translated in the reverse direction.
@@ -406,29 +406,29 @@ Public Class Form1
                     ' empty selection.
                     langParam = 逆方向翻訳言語ToFrom検索(cbLang.SelectedIndex)
                     If langParam = -1 Then
-                        isSlected = False
+                        isSelected = False
                     End If
                 End If
             Case "txOrgn"
                 If txOrgn.SelectionLength() = 0 Then
-                    isSlected = False
+                    isSelected = False
                 Else
                     selectedText = txOrgn.SelectedText()
                 End If
             Case "txBody"
                 If txBody.SelectionLength() = 0 Then
-                    isSlected = False
+                    isSelected = False
                 Else
                     selectedText = txBody.SelectedText()
                     langParam = 逆方向翻訳言語ToFrom検索(cbLang.SelectedIndex)
                     If langParam = -1 Then
-                        isSlected = False
+                        isSelected = False
                     End If
                 End If
         End Select
 
 
-        If Not isSlected Then
+        If Not isSelected Then
             MsgBox("翻訳を試したい箇所を選択してください。", MsgBoxStyle.OkOnly, "注意")
             Exit Sub
         End If
@@ -814,8 +814,6 @@ Public Class Form1
     End Sub
 
     Private Sub 設定_Click(sender As Object, e As EventArgs)
-        Dim dummy As Form3Front = New Form3Front
-
         Form3Front.StartPosition = FormStartPosition.CenterScreen
         Form3Front.Show()
     End Sub
@@ -866,7 +864,7 @@ Public Class Form1
     ''' <summary>
     ''' The radio buttons act only while 翻訳検証 is checked. Any choice also stops the blinking.
     ''' </summary>
-    Private Sub RB検証結果_CheckedChanged1(sender As Object, e As EventArgs) Handles RB原文.CheckedChanged
+    Private Sub RB原文_CheckedChanged(sender As Object, e As EventArgs) Handles RB原文.CheckedChanged
         If CB翻訳検証.Checked() Then
             TE翻訳検証点滅.Enabled = False '点滅による警告を停止する
             SplitContainer25.Panel2.BackColor = Color.LightSteelBlue
@@ -879,7 +877,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub RB検証結果_CheckedChanged2(sender As Object, e As EventArgs) Handles RB検証後.CheckedChanged
+    Private Sub RB検証後_CheckedChanged(sender As Object, e As EventArgs) Handles RB検証後.CheckedChanged
         If CB翻訳検証.Checked() Then
             TE翻訳検証点滅.Enabled = False '点滅による警告を停止する
             SplitContainer25.Panel2.BackColor = Color.LightSteelBlue

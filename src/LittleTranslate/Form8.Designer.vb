@@ -30,7 +30,7 @@ Partial Class Form8
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.終了ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.翻訳ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.翻訳Tool1StripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.翻訳音声ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.翻訳中止ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.メール送受信ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.設定ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -217,7 +217,7 @@ Partial Class Form8
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.MenuStrip1.BackColor = System.Drawing.Color.Transparent
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.None
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.終了ToolStripMenuItem, Me.翻訳ToolStripMenuItem, Me.翻訳Tool1StripMenuItem, Me.翻訳中止ToolStripMenuItem, Me.メール送受信ToolStripMenuItem, Me.設定ToolStripMenuItem, Me.ヘルプToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.終了ToolStripMenuItem, Me.翻訳ToolStripMenuItem, Me.翻訳音声ToolStripMenuItem, Me.翻訳中止ToolStripMenuItem, Me.メール送受信ToolStripMenuItem, Me.設定ToolStripMenuItem, Me.ヘルプToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4})
         Me.MenuStrip1.Location = New System.Drawing.Point(10, 3)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(482, 24)
@@ -240,13 +240,13 @@ Partial Class Form8
         Me.翻訳ToolStripMenuItem.Text = "翻訳"
         AddHandler Me.翻訳ToolStripMenuItem.Click, AddressOf Me.翻訳_Click
         '
-        '翻訳Tool1StripMenuItem
+        '翻訳音声ToolStripMenuItem
         '
-        Me.翻訳Tool1StripMenuItem.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.翻訳Tool1StripMenuItem.Name = "翻訳Tool1StripMenuItem"
-        Me.翻訳Tool1StripMenuItem.Size = New System.Drawing.Size(61, 20)
-        Me.翻訳Tool1StripMenuItem.Text = "翻訳♪"
-        AddHandler Me.翻訳Tool1StripMenuItem.Click, AddressOf Me.翻訳音声_Click
+        Me.翻訳音声ToolStripMenuItem.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.翻訳音声ToolStripMenuItem.Name = "翻訳音声ToolStripMenuItem"
+        Me.翻訳音声ToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
+        Me.翻訳音声ToolStripMenuItem.Text = "翻訳♪"
+        AddHandler Me.翻訳音声ToolStripMenuItem.Click, AddressOf Me.翻訳音声_Click
         '
         '翻訳中止ToolStripMenuItem
         '
@@ -1160,7 +1160,7 @@ Partial Class Form8
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents 終了ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 翻訳ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 翻訳Tool1StripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 翻訳音声ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 翻訳中止ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents メール送受信ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

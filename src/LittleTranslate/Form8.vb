@@ -323,11 +323,11 @@ Public Class Form8
         End With
 
     End Sub
-    Private Sub 選択範囲tsmiの翻訳_件名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_件名.Click
+    Private Sub tsmi選択範囲の翻訳_件名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_件名.Click
 
         Call 選択範囲の翻訳(sender, e, False)
     End Sub
-    Private Sub 選択範囲tsmiの翻訳_本文_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_本文.Click
+    Private Sub tsmi選択範囲の翻訳_本文_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_本文.Click
         Call 選択範囲の翻訳(sender, e, False)
     End Sub
 
@@ -347,14 +347,14 @@ Public Class Form8
         Dim tsmi As ToolStripMenuItem = DirectCast(sender, ToolStripMenuItem)
         Dim Context As ContextMenuStrip
         Context = DirectCast(tsmi.Owner, ContextMenuStrip)
-        Dim Cntls As Control = Context.SourceControl
+        Dim sourceControl As Control = Context.SourceControl
         Dim sourceControlName As String
         Dim selected As Boolean = True
         Dim selectedText As String = ""
         Dim lang As Integer           '翻訳の向きを判定する
 
         lang = cbLang.SelectedIndex
-        sourceControlName = Cntls.Name
+        sourceControlName = sourceControl.Name
 
         ' Option Compare Text makes these name matches ignore case. An unlisted control leaves
         ' selectedText empty but selected True.
@@ -546,7 +546,7 @@ Public Class Form8
     ''' Both radio handlers fire on a switch. Only the one whose button became checked swaps, so
     ''' each switch swaps exactly once.
     ''' </summary>
-    Private Sub RB検証結果_CheckedChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB原文.CheckedChanged
+    Private Sub RB原文_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB原文.CheckedChanged
 
         If CB翻訳検証.Checked = True Then
             TE翻訳検証点滅.Enabled = False
@@ -559,7 +559,7 @@ Public Class Form8
 
     End Sub
 
-    Private Sub RB検証結果_CheckedChanged2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB検証後.CheckedChanged
+    Private Sub RB検証後_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB検証後.CheckedChanged
 
         If CB翻訳検証.Checked = True Then
             TE翻訳検証点滅.Enabled = False

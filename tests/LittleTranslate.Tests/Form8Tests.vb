@@ -37,7 +37,7 @@ Public Class Form8Tests
             Using form = Ui.ShowForm8()
                 form.cbLang.SelectedIndex = INDX_LANG_EN_TO_JP
                 form.txOrgnSubj.Text = "Hello"
-                Dialogs.Click(form.翻訳Tool1StripMenuItem)
+                Dialogs.Click(form.翻訳音声ToolStripMenuItem)
                 Assert.Equal("翻訳が終了しました。", Dialogs.NextMessage())
                 Assert.Equal("[JA] Hello", form.txSubject.Text)
             End Using
