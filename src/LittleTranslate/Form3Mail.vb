@@ -7,7 +7,7 @@ Partial Public Class Form3Mail
     Public Sub SelectedAcount(ByVal argSelectedAcount As String)
         _SelectedAcount = argSelectedAcount
     End Sub
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form3Mail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim loSettings As Settings = Settings.Instance
             If _SelectedAcount = "1" Then
