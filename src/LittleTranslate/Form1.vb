@@ -221,8 +221,6 @@ Public Class Form1
         ' Decryption runs only when both in-memory lists are still Nothing. Loading the form again
         ' keeps the lists already built instead of reading them back from settings.
         If ReceivedMailsTemp Is Nothing And SendedMailsTemp Is Nothing Then
-            Dim myProgress As ProgressBar = New ProgressBar
-
             ProgressStop = True '単に表示するだけの進捗状況バーにする
             ProgressBar.Main("送受信済みメールを復元しています...")
 
@@ -319,10 +317,10 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This runs on Enter, not on text change, and opens Form7 modally. Case Else covers txCC, the
+    ''' This opens Form7 modally when one of the boxes is entered. Case Else covers txCC, the
     ''' only other control this handler is attached to.
     ''' </summary>
-    Private Sub テキストBOX編集_TextChanged(sender As Object, e As EventArgs) Handles txSender.Enter, txRecipient.Enter, txCC.Enter
+    Private Sub テキストBOX編集_Enter(sender As Object, e As EventArgs) Handles txSender.Enter, txRecipient.Enter, txCC.Enter
         Dim zoomForm As Form7 = New Form7
 
         Select Case DirectCast(sender, Control).Name

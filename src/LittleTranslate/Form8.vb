@@ -323,11 +323,11 @@ Public Class Form8
         End With
 
     End Sub
-    Private Sub tsmi選択範囲の翻訳_件名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_件名.Click
+    Private Sub 選択範囲の翻訳_件名_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_件名.Click
 
         Call 選択範囲の翻訳(sender, e, False)
     End Sub
-    Private Sub tsmi選択範囲の翻訳_本文_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_本文.Click
+    Private Sub 選択範囲の翻訳_本文_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmi選択範囲の翻訳_本文.Click
         Call 選択範囲の翻訳(sender, e, False)
     End Sub
 
