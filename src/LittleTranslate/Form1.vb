@@ -33,7 +33,7 @@ Public Class Form1
                 cbLang.BackColor = Color.White
             Else
                 cbLang.BackColor = Color.Cyan
-                MsgBox("翻訳方法を選択してください。", 0, "注意")
+                MsgBox("翻訳方法を選択してください。", MsgBoxStyle.OkOnly, "注意")
                 Exit Sub
             End If
 
@@ -43,7 +43,7 @@ Public Class Form1
                 cbTargetsOfTranslate.BackColor = Color.White
             Else
                 cbTargetsOfTranslate.BackColor = Color.Cyan
-                MsgBox("翻訳対象を選択してください。", 0, "注意")
+                MsgBox("翻訳対象を選択してください。", MsgBoxStyle.OkOnly, "注意")
                 Exit Sub
             End If
 

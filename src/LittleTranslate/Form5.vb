@@ -25,7 +25,7 @@ Public Class Form5
 
     Private Sub 選択処理_Click(sender As Object, e As EventArgs) Handles btn選択.Click, tsmi選択.Click, lv受信メール一覧.DoubleClick
         If lv受信メール一覧.SelectedIndices.Count = 0 Then
-            MsgBox("翻訳する対象を選択してください。", 0 + 0, "注意")
+            MsgBox("翻訳する対象を選択してください。", MsgBoxStyle.OkOnly, "注意")
             Exit Sub
         End If
 
@@ -43,7 +43,7 @@ Public Class Form5
                 password = Module1.DecryptString(.SendSrvCredPassword, "study")
             End With
         Catch ex As Exception
-            MsgBox("設定ファイルの読み込みエラー", 0 + 0, "受信中の異常発生")
+            MsgBox("設定ファイルの読み込みエラー", MsgBoxStyle.OkOnly, "受信中の異常発生")
             Exit Sub
         End Try
 
@@ -69,7 +69,7 @@ Public Class Form5
             'サーバー証明書関連処理で図らずも処理がキャンセルされることを考慮し、
             'Falseの場合は中斷
             If Not pop.Connect Then
-                MsgBox("サーバ接続失敗", 0 + 0, "受信中の異常発生")
+                MsgBox("サーバ接続失敗", MsgBoxStyle.OkOnly, "受信中の異常発生")
                 Exit Sub
             End If
 
@@ -78,7 +78,7 @@ Public Class Form5
 
             'ヘッダ
             If Not mailItem.ReadHeader Then
-                MsgBox("データ受信に失敗しました", 0 + 0, "受信中の異常発生")
+                MsgBox("データ受信に失敗しました", MsgBoxStyle.OkOnly, "受信中の異常発生")
             Else
                 '読み取ったデータの利用--------------------------------
                 Dim headStream As Stream = mailItem.HeaderStream
@@ -96,7 +96,7 @@ Public Class Form5
 
             '本文(テキストのみかつ添付ファイル含む)
             If Not mailItem.ReadBody Then
-                MsgBox("データ受信に失敗しました", 0 + 0, "受信中の異常発生")
+                MsgBox("データ受信に失敗しました", MsgBoxStyle.OkOnly, "受信中の異常発生")
             Else
                 '本文（テキストのみ）
                 Dim reader本文 As New TKMP.Reader.MailReader(mailItem.DataStream)
@@ -120,7 +120,7 @@ Public Class Form5
 
             Close()
         Catch ex As Exception
-            MsgBox("メール受信中にエラーが発生しました。", 0 + 0, "受信中の異常発生")
+            MsgBox("メール受信中にエラーが発生しました。", MsgBoxStyle.OkOnly, "受信中の異常発生")
         Finally
             If Not pop Is Nothing Then
                 pop.Close()
@@ -154,7 +154,7 @@ Public Class Form5
                 password = Module1.DecryptString(.SendSrvCredPassword, "study")
             End With
         Catch ex As Exception
-            MsgBox("設定ファイルの読み込みエラー", 0 + 0, "受信中の異常発生")
+            MsgBox("設定ファイルの読み込みエラー", MsgBoxStyle.OkOnly, "受信中の異常発生")
             Exit Sub
         End Try
         'キャンセル可能な進捗状況表示 ローカルモードレス
@@ -183,7 +183,7 @@ Public Class Form5
             'Falseの場合は中斷
             If Not popSaved.Connect Then
                 ProgressStop = False 'キャンセル動作終了
-                MsgBox("サーバ接続失敗", 0 + 0, "受信中の異常発生")
+                MsgBox("サーバ接続失敗", MsgBoxStyle.OkOnly, "受信中の異常発生")
                 Exit Sub
             End If
 
@@ -219,8 +219,8 @@ Public Class Form5
             ProgressStop = False 'キャンセル動作終了
             popSaved?.Close()
             popSaved = Nothing
-            MsgBox("メール受信中にエラーが発生しました。", 0 + 0, "受信中の異常発生")
-            MsgBox(ex.Message, 0 + 0, "受信中の異常発生")
+            MsgBox("メール受信中にエラーが発生しました。", MsgBoxStyle.OkOnly, "受信中の異常発生")
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "受信中の異常発生")
         End Try
     End Sub
     Private Sub CertificateValidation(ByVal sender As Object, ByVal e As CertificateValidationArgs)
@@ -261,19 +261,19 @@ Public Class Form5
     End Sub
     Private Sub SaveReceivedMails(種類 As String, 送信日時 As String, 送信者 As String, 件名 As String, 受信インデックス As Long)
 
-        Dim enc As String
+        Dim revisedsubj As String
         With Settings.Instance
             If .ReceivedMails Is Nothing Then
                 .ReceivedMails = New System.Collections.Specialized.StringCollection
             End If
 
             If IsNothing(件名) Then
-                enc = ""
+                revisedsubj = ""
             Else
-                enc = 件名.Replace(":"c, ChrW(0))
+                revisedsubj = 件名.Replace(":"c, ChrW(0))
             End If
 
-            Dim line As String = 種類 + ":" + 送信日時.Replace(":"c, ChrW(0)) + ":" + 送信者.Replace(":"c, ChrW(0)) + ":" + enc
+            Dim line As String = 種類 + ":" + 送信日時.Replace(":"c, ChrW(0)) + ":" + 送信者.Replace(":"c, ChrW(0)) + ":" + revisedsubj
             .ReceivedMails.Insert(0, Module1.EncryptString(line, "study")) '暗号化して格納
 
             ReceivedMailsTemp.Insert(0, line + ":" + 受信インデックス.ToString)
@@ -313,17 +313,17 @@ Public Class Form5
 
     Private Sub 削除_Click(sender As Object, e As EventArgs)
         If popSaved Is Nothing Then
-            MsgBox("削除する前にメールサーバと同期をとる必要があります。" & vbCrLf & "最新化ボタンをクリックして最新メールを受信してから" & vbCrLf & "削除操作してください。", 0 + 0, "注意")
+            MsgBox("削除する前にメールサーバと同期をとる必要があります。" & vbCrLf & "最新化ボタンをクリックして最新メールを受信してから" & vbCrLf & "削除操作してください。", MsgBoxStyle.OkOnly, "注意")
             Exit Sub
         End If
 
         Dim reply As MsgBoxResult
         If lv受信メール一覧.SelectedIndices.Count = 0 Then
-            MsgBox("削除する対象のメールをマウス選択してください。", 0 + 0, "注意")
+            MsgBox("削除する対象のメールをマウス選択してください。", MsgBoxStyle.OkOnly, "注意")
             Exit Sub
         End If
 
-        reply = MsgBox("受信メールを削除しますか？", 0 + 1, "確認")
+        reply = MsgBox("受信メールを削除しますか？", MsgBoxStyle.OkCancel, "確認")
         Select Case reply
             Case vbOK
                 Try
@@ -340,7 +340,7 @@ Public Class Form5
                 Catch ex As Exception
                     popSaved.Close()
                     popSaved = Nothing
-                    MsgBox("メール削除中に異常検出しました。" & vbCrLf & "しばらくしてから最新化ボタンでメールを受信しなおしてください。", 0 + 0, "注意")
+                    MsgBox("メール削除中に異常検出しました。" & vbCrLf & "しばらくしてから最新化ボタンでメールを受信しなおしてください。", MsgBoxStyle.OkOnly, "注意")
                 End Try
 
 
